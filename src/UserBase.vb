@@ -1,0 +1,7 @@
+''' <summary>
+''' Declares no members, so it adds nothing beyond Object.
+''' </summary>
+Public Class UserBase
+
+    
+End Class

@@ -1,0 +1,549 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class syririaDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class vendorDataTable
+        Inherits Global.System.Data.TypedTableBase(Of vendorRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnvendor_id = MyBase.Columns("vendor_id")
+            Me.columnvendor_code = MyBase.Columns("vendor_code")
+            Me.columnvendor_name = MyBase.Columns("vendor_name")
+            Me.columnvendor_address = MyBase.Columns("vendor_address")
+            Me.columnnpwp = MyBase.Columns("npwp")
+            Me.columnnpwp_name = MyBase.Columns("npwp_name")
+            Me.columnbank_name = MyBase.Columns("bank_name")
+            Me.columnbranch = MyBase.Columns("branch")
+            Me.columnaccount_no = MyBase.Columns("account_no")
+            Me.columnbeneficiary = MyBase.Columns("beneficiary")
+            Me.columnswift_code = MyBase.Columns("swift_code")
+            Me.columnppn_tax_id = MyBase.Columns("ppn_tax_id")
+            Me.columnpph_tax_id = MyBase.Columns("pph_tax_id")
+            Me.columnppn = MyBase.Columns("ppn")
+            Me.columnpph = MyBase.Columns("pph")
+            Me.columnactive = MyBase.Columns("active")
+            Me.columnentry_by = MyBase.Columns("entry_by")
+            Me.columnentry_date = MyBase.Columns("entry_date")
+            Me.columnsync_by = MyBase.Columns("sync_by")
+            Me.columnsync_date = MyBase.Columns("sync_date")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnvendor_id = New Global.System.Data.DataColumn("vendor_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvendor_id)
+            Me.columnvendor_code = New Global.System.Data.DataColumn("vendor_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvendor_code)
+            Me.columnvendor_name = New Global.System.Data.DataColumn("vendor_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvendor_name)
+            Me.columnvendor_address = New Global.System.Data.DataColumn("vendor_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvendor_address)
+            Me.columnnpwp = New Global.System.Data.DataColumn("npwp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnpwp)
+            Me.columnnpwp_name = New Global.System.Data.DataColumn("npwp_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnpwp_name)
+            Me.columnbank_name = New Global.System.Data.DataColumn("bank_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbank_name)
+            Me.columnbranch = New Global.System.Data.DataColumn("branch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbranch)
+            Me.columnaccount_no = New Global.System.Data.DataColumn("account_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaccount_no)
+            Me.columnbeneficiary = New Global.System.Data.DataColumn("beneficiary", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbeneficiary)
+            Me.columnswift_code = New Global.System.Data.DataColumn("swift_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnswift_code)
+            Me.columnppn_tax_id = New Global.System.Data.DataColumn("ppn_tax_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnppn_tax_id)
+            Me.columnpph_tax_id = New Global.System.Data.DataColumn("pph_tax_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpph_tax_id)
+            Me.columnppn = New Global.System.Data.DataColumn("ppn", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnppn)
+            Me.columnpph = New Global.System.Data.DataColumn("pph", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpph)
+            Me.columnactive = New Global.System.Data.DataColumn("active", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnactive)
+            Me.columnentry_by = New Global.System.Data.DataColumn("entry_by", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnentry_by)
+            Me.columnentry_date = New Global.System.Data.DataColumn("entry_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnentry_date)
+            Me.columnsync_by = New Global.System.Data.DataColumn("sync_by", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsync_by)
+            Me.columnsync_date = New Global.System.Data.DataColumn("sync_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsync_date)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnvendor_id}, true))
+            Me.columnvendor_id.AutoIncrement = true
+            Me.columnvendor_id.AutoIncrementSeed = -1
+            Me.columnvendor_id.AutoIncrementStep = -1
+            Me.columnvendor_id.AllowDBNull = false
+            Me.columnvendor_id.Unique = true
+            Me.columnvendor_code.MaxLength = 50
+            Me.columnvendor_name.MaxLength = 200
+            Me.columnvendor_address.MaxLength = 500
+            Me.columnnpwp.MaxLength = 100
+            Me.columnnpwp_name.MaxLength = 200
+            Me.columnbank_name.MaxLength = 200
+            Me.columnbranch.MaxLength = 200
+            Me.columnaccount_no.MaxLength = 100
+            Me.columnbeneficiary.MaxLength = 200
+            Me.columnswift_code.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewvendorRow() As vendorRow
+            Return CType(Me.NewRow,vendorRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New vendorRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(vendorRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.vendorRowChangedEvent) Is Nothing) Then
+                RaiseEvent vendorRowChanged(Me, New vendorRowChangeEvent(CType(e.Row,vendorRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.vendorRowChangingEvent) Is Nothing) Then
+                RaiseEvent vendorRowChanging(Me, New vendorRowChangeEvent(CType(e.Row,vendorRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.vendorRowDeletedEvent) Is Nothing) Then
+                RaiseEvent vendorRowDeleted(Me, New vendorRowChangeEvent(CType(e.Row,vendorRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.vendorRowDeletingEvent) Is Nothing) Then
+                RaiseEvent vendorRowDeleting(Me, New vendorRowChangeEvent(CType(e.Row,vendorRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemovevendorRow(ByVal row As vendorRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As syririaDataSet = New syririaDataSet
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "vendorDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class vendor_handlingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of vendor_handlingRow)
+        
+        Private columnvendor_handling_id As Global.System.Data.DataColumn
+        
+        Private columnvendor_handling_code As Global.System.Data.DataColumn
+        
+        Private columnvendor_handling_name As Global.System.Data.DataColumn
+        
+        Private columnvendor_handling_address As Global.System.Data.DataColumn
+        
+        Private columnnpwp As Global.System.Data.DataColumn
+        
+        Private columnnpwp_name As Global.System.Data.DataColumn
+        
+        Private columnbank_name As Global.System.Data.DataColumn
+        
+        Private columnbranch As Global.System.Data.DataColumn
+        
+        Private columnaccount_no As Global.System.Data.DataColumn
+        
+        Private columnbeneficiary As Global.System.Data.DataColumn
+        
+        Private columnswift_code As Global.System.Data.DataColumn
+        
+        Private columnppn_tax_id As Global.System.Data.DataColumn
+        
+        Private columnpph_tax_id As Global.System.Data.DataColumn
+        
+        Private columnppn As Global.System.Data.DataColumn
+        
+        Private columnpph As Global.System.Data.DataColumn
+        
+        Private columnactive As Global.System.Data.DataColumn
+        
+        Private columnvendor_handling_rule As Global.System.Data.DataColumn
+        
+        Private columnentry_by As Global.System.Data.DataColumn
+        
+        Private columnentry_date As Global.System.Data.DataColumn
+        
+        Private columnsync_by As Global.System.Data.DataColumn
+        
+        Private columnsync_date As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "vendor_handling"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property vendor_handling_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvendor_handling_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property vendor_handling_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvendor_handling_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property vendor_handling_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvendor_handling_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property vendor_handling_addressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvendor_handling_address
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property npwpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnpwp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property npwp_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnpwp_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property bank_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbank_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property branchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbranch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property account_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaccount_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property beneficiaryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnbeneficiary
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property swift_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnswift_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ppn_tax_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnppn_tax_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pph_tax_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpph_tax_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ppnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnppn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pphColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpph
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property activeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnactive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property vendor_handling_ruleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvendor_handling_rule
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property entry_byColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnentry_by
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property entry_dateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnentry_date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sync_byColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsync_by
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sync_dateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsync_date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As vendor_handlingRow
+            Get
+                Return CType(Me.Rows(index),vendor_handlingRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vendor_handlingRowChanging As vendor_handlingRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vendor_handlingRowChanged As vendor_handlingRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vendor_handlingRowDeleting As vendor_handlingRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vendor_handlingRowDeleted As vendor_handlingRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub Addvendor_handlingRow(ByVal row As vendor_handlingRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function Addvendor_handlingRow( _
+                    ByVal vendor_handling_code As String,  _
+                    ByVal vendor_handling_name As String,  _
+                    ByVal vendor_handling_address As String,  _
+                    ByVal npwp As String,  _
+                    ByVal npwp_name As String,  _
+                    ByVal bank_name As String,  _
+                    ByVal branch As String,  _
+                    ByVal account_no As String,  _
+                    ByVal beneficiary As String,  _
+                    ByVal swift_code As String,  _
+                    ByVal ppn_tax_id As Integer,  _
+                    ByVal pph_tax_id As Integer,  _
+                    ByVal ppn As Decimal,  _
+                    ByVal pph As Decimal,  _
+                    ByVal active As Integer,  _
+                    ByVal vendor_handling_rule As Integer,  _
+                    ByVal entry_by As Integer,  _
+                    ByVal entry_date As Date,  _
+                    ByVal sync_by As Integer,  _
+                    ByVal sync_date As Date) As vendor_handlingRow
+            Dim rowvendor_handlingRow As vendor_handlingRow = CType(Me.NewRow,vendor_handlingRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, vendor_handling_code, vendor_handling_name, vendor_handling_address, npwp, npwp_name, bank_name, branch, account_no, beneficiary, swift_code, ppn_tax_id, pph_tax_id, ppn, pph, active, vendor_handling_rule, entry_by, entry_date, sync_by, sync_date}
+            rowvendor_handlingRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowvendor_handlingRow)
+            Return rowvendor_handlingRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindByvendor_handling_id(ByVal vendor_handling_id As Integer) As vendor_handlingRow
+            Return CType(Me.Rows.Find(New Object() {vendor_handling_id}),vendor_handlingRow)
+        End Function
+        
+    End Class
+    
+End Class

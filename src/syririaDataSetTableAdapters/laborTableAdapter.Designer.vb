@@ -1,0 +1,1840 @@
+Namespace syririaDataSetTableAdapters
+	
+	'''<summary>
+	'''Represents the connection and commands used to retrieve and save data.
+	'''</summary>
+	<Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+	 Global.System.ComponentModel.ToolboxItem(true),  _
+	 Global.System.ComponentModel.DataObjectAttribute(true),  _
+	 Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+		", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+	 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+	Public Class laborTableAdapter
+		Inherits Global.System.ComponentModel.Component
+		
+		Private WithEvents _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+		
+		Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
+		
+		Private _transaction As Global.MySql.Data.MySqlClient.MySqlTransaction
+		
+		Private _commandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand
+		
+		Private _clearBeforeFill As Boolean
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Public Sub New()
+			MyBase.New
+			Me.ClearBeforeFill = true
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Protected Friend ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+			Get
+				If (Me._adapter Is Nothing) Then
+					Me.InitAdapter
+				End If
+				Return Me._adapter
+			End Get
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Friend Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
+			Get
+				If (Me._connection Is Nothing) Then
+					Me.InitConnection
+				End If
+				Return Me._connection
+			End Get
+			Set
+				Me._connection = value
+				If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+					Me.Adapter.InsertCommand.Connection = value
+				End If
+				If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+					Me.Adapter.DeleteCommand.Connection = value
+				End If
+				If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+					Me.Adapter.UpdateCommand.Connection = value
+				End If
+				Dim i As Integer = 0
+				Do While (i < Me.CommandCollection.Length)
+					If (Not (Me.CommandCollection(i)) Is Nothing) Then
+						CType(Me.CommandCollection(i),Global.MySql.Data.MySqlClient.MySqlCommand).Connection = value
+					End If
+					i = (i + 1)
+				Loop
+			End Set
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Friend Property Transaction() As Global.MySql.Data.MySqlClient.MySqlTransaction
+			Get
+				Return Me._transaction
+			End Get
+			Set
+				Me._transaction = value
+				Dim i As Integer = 0
+				Do While (i < Me.CommandCollection.Length)
+					Me.CommandCollection(i).Transaction = Me._transaction
+					i = (i + 1)
+				Loop
+				If ((Not (Me.Adapter) Is Nothing)  _
+							AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+					Me.Adapter.DeleteCommand.Transaction = Me._transaction
+				End If
+				If ((Not (Me.Adapter) Is Nothing)  _
+							AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+					Me.Adapter.InsertCommand.Transaction = Me._transaction
+				End If
+				If ((Not (Me.Adapter) Is Nothing)  _
+							AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+					Me.Adapter.UpdateCommand.Transaction = Me._transaction
+				End If
+			End Set
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Protected ReadOnly Property CommandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand()
+			Get
+				If (Me._commandCollection Is Nothing) Then
+					Me.InitCommandCollection
+				End If
+				Return Me._commandCollection
+			End Get
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Public Property ClearBeforeFill() As Boolean
+			Get
+				Return Me._clearBeforeFill
+			End Get
+			Set
+				Me._clearBeforeFill = value
+			End Set
+		End Property
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Private Sub InitAdapter()
+			Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
+			Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+			tableMapping.SourceTable = "Table"
+			tableMapping.DataSetTable = "labor"
+			tableMapping.ColumnMappings.Add("labor_id", "labor_id")
+			tableMapping.ColumnMappings.Add("labor_name", "labor_name")
+			tableMapping.ColumnMappings.Add("labor_address", "labor_address")
+			tableMapping.ColumnMappings.Add("npwp", "npwp")
+			tableMapping.ColumnMappings.Add("npwp_name", "npwp_name")
+			tableMapping.ColumnMappings.Add("bank_name", "bank_name")
+			tableMapping.ColumnMappings.Add("branch", "branch")
+			tableMapping.ColumnMappings.Add("account_no", "account_no")
+			tableMapping.ColumnMappings.Add("beneficiary", "beneficiary")
+			tableMapping.ColumnMappings.Add("swift_code", "swift_code")
+			tableMapping.ColumnMappings.Add("ppn_tax_id", "ppn_tax_id")
+			tableMapping.ColumnMappings.Add("pph_tax_id", "pph_tax_id")
+			tableMapping.ColumnMappings.Add("ppn", "ppn")
+			tableMapping.ColumnMappings.Add("pph", "pph")
+			tableMapping.ColumnMappings.Add("active", "active")
+			tableMapping.ColumnMappings.Add("entry_by", "entry_by")
+			tableMapping.ColumnMappings.Add("entry_date", "entry_date")
+			tableMapping.ColumnMappings.Add("sync_by", "sync_by")
+			tableMapping.ColumnMappings.Add("sync_date", "sync_date")
+			Me._adapter.TableMappings.Add(tableMapping)
+			Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._adapter.DeleteCommand.Connection = Me.Connection
+			Me._adapter.DeleteCommand.CommandText = "DELETE FROM `labor` WHERE ((`labor_id` = @p1) AND ((@p2 = 1 AND `labor_name` IS "& _ 
+				"NULL) OR (`labor_name` = @p3)) AND ((@p4 = 1 AND `labor_address` IS NULL) OR (`l"& _ 
+				"abor_address` = @p5)) AND ((@p6 = 1 AND `npwp` IS NULL) OR (`npwp` = @p7)) AND ("& _ 
+				"(@p8 = 1 AND `npwp_name` IS NULL) OR (`npwp_name` = @p9)) AND ((@p10 = 1 AND `ba"& _ 
+				"nk_name` IS NULL) OR (`bank_name` = @p11)) AND ((@p12 = 1 AND `branch` IS NULL) "& _ 
+				"OR (`branch` = @p13)) AND ((@p14 = 1 AND `account_no` IS NULL) OR (`account_no` "& _ 
+				"= @p15)) AND ((@p16 = 1 AND `beneficiary` IS NULL) OR (`beneficiary` = @p17)) AN"& _ 
+				"D ((@p18 = 1 AND `swift_code` IS NULL) OR (`swift_code` = @p19)) AND ((@p20 = 1 "& _ 
+				"AND `ppn_tax_id` IS NULL) OR (`ppn_tax_id` = @p21)) AND ((@p22 = 1 AND `pph_tax_"& _ 
+				"id` IS NULL) OR (`pph_tax_id` = @p23)) AND ((@p24 = 1 AND `ppn` IS NULL) OR (`pp"& _ 
+				"n` = @p25)) AND ((@p26 = 1 AND `pph` IS NULL) OR (`pph` = @p27)) AND ((@p28 = 1 "& _ 
+				"AND `active` IS NULL) OR (`active` = @p29)) AND ((@p30 = 1 AND `entry_by` IS NUL"& _ 
+				"L) OR (`entry_by` = @p31)) AND ((@p32 = 1 AND `entry_date` IS NULL) OR (`entry_d"& _ 
+				"ate` = @p33)) AND ((@p34 = 1 AND `sync_by` IS NULL) OR (`sync_by` = @p35)) AND ("& _ 
+				"(@p36 = 1 AND `sync_date` IS NULL) OR (`sync_date` = @p37)))"
+			Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+			Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p1"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p2"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p3"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p4"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p5"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p6"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p7"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p8"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p9"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p10"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p11"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p12"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p13"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p14"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p15"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p16"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p17"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p18"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p19"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p20"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p21"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p22"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p23"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p24"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p25"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p26"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p27"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p28"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p29"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p30"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p31"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p32"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p33"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p34"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p35"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p36"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p37"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.DeleteCommand.Parameters.Add(param)
+			Me._adapter.InsertCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._adapter.InsertCommand.Connection = Me.Connection
+			Me._adapter.InsertCommand.CommandText = "INSERT INTO `labor` (`labor_name`, `labor_address`, `npwp`, `npwp_name`, `bank_na"& _ 
+				"me`, `branch`, `account_no`, `beneficiary`, `swift_code`, `ppn_tax_id`, `pph_tax"& _ 
+				"_id`, `ppn`, `pph`, `active`, `entry_by`, `entry_date`, `sync_by`, `sync_date`) "& _ 
+				"VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14"& _ 
+				", @p15, @p16, @p17, @p18)"
+			Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p1"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p2"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p3"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p4"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p5"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p6"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p7"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p8"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p9"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p10"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p11"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p12"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p13"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p14"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p15"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p16"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p17"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p18"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			Me._adapter.InsertCommand.Parameters.Add(param)
+			Me._adapter.UpdateCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._adapter.UpdateCommand.Connection = Me.Connection
+			Me._adapter.UpdateCommand.CommandText = "UPDATE `labor` SET `labor_name` = @p1, `labor_address` = @p2, `npwp` = @p3, `npwp"& _ 
+				"_name` = @p4, `bank_name` = @p5, `branch` = @p6, `account_no` = @p7, `beneficiar"& _ 
+				"y` = @p8, `swift_code` = @p9, `ppn_tax_id` = @p10, `pph_tax_id` = @p11, `ppn` = @"& _ 
+				"p12, `pph` = @p13, `active` = @p14, `entry_by` = @p15, `entry_date` = @p16, `syn"& _ 
+				"c_by` = @p17, `sync_date` = @p18 WHERE ((`labor_id` = @p19) AND ((@p20 = 1 AND `"& _ 
+				"labor_name` IS NULL) OR (`labor_name` = @p21)) AND ((@p22 = 1 AND `labor_address"& _ 
+				"` IS NULL) OR (`labor_address` = @p23)) AND ((@p24 = 1 AND `npwp` IS NULL) OR (`"& _ 
+				"npwp` = @p25)) AND ((@p26 = 1 AND `npwp_name` IS NULL) OR (`npwp_name` = @p27)) "& _ 
+				"AND ((@p28 = 1 AND `bank_name` IS NULL) OR (`bank_name` = @p29)) AND ((@p30 = 1 "& _ 
+				"AND `branch` IS NULL) OR (`branch` = @p31)) AND ((@p32 = 1 AND `account_no` IS N"& _ 
+				"ULL) OR (`account_no` = @p33)) AND ((@p34 = 1 AND `beneficiary` IS NULL) OR (`be"& _ 
+				"neficiary` = @p35)) AND ((@p36 = 1 AND `swift_code` IS NULL) OR (`swift_code` = "& _ 
+				"@p37)) AND ((@p38 = 1 AND `ppn_tax_id` IS NULL) OR (`ppn_tax_id` = @p39)) AND ((@"& _ 
+				"p40 = 1 AND `pph_tax_id` IS NULL) OR (`pph_tax_id` = @p41)) AND ((@p42 = 1 AND `"& _ 
+				"ppn` IS NULL) OR (`ppn` = @p43)) AND ((@p44 = 1 AND `pph` IS NULL) OR (`pph` = @"& _ 
+				"p45)) AND ((@p46 = 1 AND `active` IS NULL) OR (`active` = @p47)) AND ((@p48 = 1 "& _ 
+				"AND `entry_by` IS NULL) OR (`entry_by` = @p49)) AND ((@p50 = 1 AND `entry_date` "& _ 
+				"IS NULL) OR (`entry_date` = @p51)) AND ((@p52 = 1 AND `sync_by` IS NULL) OR (`sy"& _ 
+				"nc_by` = @p53)) AND ((@p54 = 1 AND `sync_date` IS NULL) OR (`sync_date` = @p55))"& _ 
+				")"
+			Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p1"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p2"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p3"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p4"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p5"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p6"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p7"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p8"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p9"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p10"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p11"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p12"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p13"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p14"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p15"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p16"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p17"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p18"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p19"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p20"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p21"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p22"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p23"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "labor_address"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p24"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p25"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p26"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p27"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "npwp_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p28"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p29"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "bank_name"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p30"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p31"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "branch"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p32"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p33"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "account_no"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p34"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p35"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "beneficiary"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p36"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p37"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.IsNullable = true
+			param.SourceColumn = "swift_code"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p38"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p39"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p40"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p41"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p42"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p43"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "ppn"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p44"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p45"
+			param.DbType = Global.System.Data.DbType.[Decimal]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.NewDecimal
+			param.IsNullable = true
+			param.SourceColumn = "pph"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p46"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p47"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "active"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p48"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p49"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p50"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p51"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "entry_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p52"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p53"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_by"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p54"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			param.SourceColumnNullMapping = true
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@p55"
+			param.DbType = Global.System.Data.DbType.DateTime
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.DateTime
+			param.IsNullable = true
+			param.SourceColumn = "sync_date"
+			param.SourceVersion = Global.System.Data.DataRowVersion.Original
+			Me._adapter.UpdateCommand.Parameters.Add(param)
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Private Sub InitConnection()
+			Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
+			Me._connection.ConnectionString = My.MySettings.Default.syririalocalConnectionString
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+		Private Sub InitCommandCollection()
+			Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(3) {}
+			Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._commandCollection(0).Connection = Me.Connection
+			Me._commandCollection(0).CommandText = "SELECT `labor_id`, `labor_name`, `labor_address`, `npwp`, `npwp_name`, `bank_name"& _ 
+				"`, `branch`, `account_no`, `beneficiary`, `swift_code`, `ppn_tax_id`, `pph_tax_i"& _ 
+				"d`, `ppn`, `pph`, `active`, `entry_by`, `entry_date`, `sync_by`, `sync_date` FRO"& _ 
+				"M `labor`"
+			Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+			Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._commandCollection(1).Connection = Me.Connection
+			Me._commandCollection(1).CommandText = "SELECT labor_id, labor_name"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   labor"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (active = 1)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY labor_name"
+			Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+			Me._commandCollection(2) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._commandCollection(2).Connection = Me.Connection
+			Me._commandCollection(2).CommandText = "INSERT INTO labor"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"             (labor_id, labor_name, pph_"& _ 
+				"tax_id)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES (@laborId, @LaborName, @pphTaxId)"
+			Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
+			Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@laborId"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "labor_id"
+			Me._commandCollection(2).Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@LaborName"
+			param.DbType = Global.System.Data.DbType.[String]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+			param.Size = 200
+			param.IsNullable = true
+			param.SourceColumn = "labor_name"
+			Me._commandCollection(2).Parameters.Add(param)
+			param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+			param.ParameterName = "@pphTaxId"
+			param.DbType = Global.System.Data.DbType.[Int32]
+			param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.[Int32]
+			param.IsNullable = true
+			param.SourceColumn = "pph_tax_id"
+			Me._commandCollection(2).Parameters.Add(param)
+			Me._commandCollection(3) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+			Me._commandCollection(3).Connection = Me.Connection
+			Me._commandCollection(3).CommandText = "SELECT coalesce(MAX(labor_id), 0) AS Expr1"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   labor"
+			Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
+		End Sub
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+		Public Overloads Overridable Function Fill(ByVal dataTable As syririaDataSet.laborDataTable) As Integer
+			Me.Adapter.SelectCommand = Me.CommandCollection(0)
+			If (Me.ClearBeforeFill = true) Then
+				dataTable.Clear
+			End If
+			Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+			Return returnValue
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+		Public Overloads Overridable Function GetData() As syririaDataSet.laborDataTable
+			Me.Adapter.SelectCommand = Me.CommandCollection(0)
+			Dim dataTable As syririaDataSet.laborDataTable = New syririaDataSet.laborDataTable()
+			Me.Adapter.Fill(dataTable)
+			Return dataTable
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+		Public Overloads Overridable Function FillBytrx(ByVal dataTable As syririaDataSet.laborDataTable) As Integer
+			Me.Adapter.SelectCommand = Me.CommandCollection(1)
+			If (Me.ClearBeforeFill = true) Then
+				dataTable.Clear
+			End If
+			Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+			Return returnValue
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
+		Public Overloads Overridable Function GetDataBytrx() As syririaDataSet.laborDataTable
+			Me.Adapter.SelectCommand = Me.CommandCollection(1)
+			Dim dataTable As syririaDataSet.laborDataTable = New syririaDataSet.laborDataTable()
+			Me.Adapter.Fill(dataTable)
+			Return dataTable
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+		Public Overloads Overridable Function Update(ByVal dataTable As syririaDataSet.laborDataTable) As Integer
+			Return Me.Adapter.Update(dataTable)
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+		Public Overloads Overridable Function Update(ByVal dataSet As syririaDataSet) As Integer
+			Return Me.Adapter.Update(dataSet, "labor")
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+		Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+			Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+		Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+			Return Me.Adapter.Update(dataRows)
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+		Public Overloads Overridable Function Delete( _
+					ByVal p1 As Integer,  _
+					ByVal p3 As String,  _
+					ByVal p5 As String,  _
+					ByVal p7 As String,  _
+					ByVal p9 As String,  _
+					ByVal p11 As String,  _
+					ByVal p13 As String,  _
+					ByVal p15 As String,  _
+					ByVal p17 As String,  _
+					ByVal p19 As String,  _
+					ByVal p21 As Global.System.Nullable(Of Integer),  _
+					ByVal p23 As Global.System.Nullable(Of Integer),  _
+					ByVal p25 As Global.System.Nullable(Of Decimal),  _
+					ByVal p27 As Global.System.Nullable(Of Decimal),  _
+					ByVal p29 As Global.System.Nullable(Of Integer),  _
+					ByVal p31 As Global.System.Nullable(Of Integer),  _
+					ByVal p33 As Global.System.Nullable(Of Date),  _
+					ByVal p35 As Global.System.Nullable(Of Integer),  _
+					ByVal p37 As Global.System.Nullable(Of Date)) As Integer
+			Me.Adapter.DeleteCommand.Parameters(0).Value = CType(p1,Integer)
+			If (p3 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(2).Value = CType(p3,String)
+			End If
+			If (p5 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(4).Value = CType(p5,String)
+			End If
+			If (p7 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(6).Value = CType(p7,String)
+			End If
+			If (p9 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(7).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(8).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(7).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(8).Value = CType(p9,String)
+			End If
+			If (p11 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(9).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(10).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(9).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(10).Value = CType(p11,String)
+			End If
+			If (p13 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(11).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(12).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(11).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(12).Value = CType(p13,String)
+			End If
+			If (p15 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(13).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(14).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(13).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(14).Value = CType(p15,String)
+			End If
+			If (p17 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(15).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(16).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(15).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(16).Value = CType(p17,String)
+			End If
+			If (p19 Is Nothing) Then
+				Me.Adapter.DeleteCommand.Parameters(17).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(18).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.DeleteCommand.Parameters(17).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(18).Value = CType(p19,String)
+			End If
+			If (p21.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(19).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(20).Value = CType(p21.Value,Integer)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(19).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(20).Value = Global.System.DBNull.Value
+			End If
+			If (p23.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(21).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(22).Value = CType(p23.Value,Integer)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(21).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(22).Value = Global.System.DBNull.Value
+			End If
+			If (p25.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(23).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(24).Value = CType(p25.Value,Decimal)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(23).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(24).Value = Global.System.DBNull.Value
+			End If
+			If (p27.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(25).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(26).Value = CType(p27.Value,Decimal)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(25).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(26).Value = Global.System.DBNull.Value
+			End If
+			If (p29.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(27).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(28).Value = CType(p29.Value,Integer)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(27).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(28).Value = Global.System.DBNull.Value
+			End If
+			If (p31.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(29).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(30).Value = CType(p31.Value,Integer)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(29).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(30).Value = Global.System.DBNull.Value
+			End If
+			If (p33.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(31).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(32).Value = CType(p33.Value,Date)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(31).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(32).Value = Global.System.DBNull.Value
+			End If
+			If (p35.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(33).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(34).Value = CType(p35.Value,Integer)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(33).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(34).Value = Global.System.DBNull.Value
+			End If
+			If (p37.HasValue = true) Then
+				Me.Adapter.DeleteCommand.Parameters(35).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(36).Value = CType(p37.Value,Date)
+			Else
+				Me.Adapter.DeleteCommand.Parameters(35).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(36).Value = Global.System.DBNull.Value
+			End If
+			Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+			If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+						<> Global.System.Data.ConnectionState.Open) Then
+				Me.Adapter.DeleteCommand.Connection.Open
+			End If
+			Try 
+				Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+				Return returnValue
+			Finally
+				If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+					Me.Adapter.DeleteCommand.Connection.Close
+				End If
+			End Try
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+		Public Overloads Overridable Function Insert( _
+					ByVal p1 As String,  _
+					ByVal p2 As String,  _
+					ByVal p3 As String,  _
+					ByVal p4 As String,  _
+					ByVal p5 As String,  _
+					ByVal p6 As String,  _
+					ByVal p7 As String,  _
+					ByVal p8 As String,  _
+					ByVal p9 As String,  _
+					ByVal p10 As Global.System.Nullable(Of Integer),  _
+					ByVal p11 As Global.System.Nullable(Of Integer),  _
+					ByVal p12 As Global.System.Nullable(Of Decimal),  _
+					ByVal p13 As Global.System.Nullable(Of Decimal),  _
+					ByVal p14 As Global.System.Nullable(Of Integer),  _
+					ByVal p15 As Global.System.Nullable(Of Integer),  _
+					ByVal p16 As Global.System.Nullable(Of Date),  _
+					ByVal p17 As Global.System.Nullable(Of Integer),  _
+					ByVal p18 As Global.System.Nullable(Of Date)) As Integer
+			If (p1 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(0).Value = CType(p1,String)
+			End If
+			If (p2 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(1).Value = CType(p2,String)
+			End If
+			If (p3 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(2).Value = CType(p3,String)
+			End If
+			If (p4 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(3).Value = CType(p4,String)
+			End If
+			If (p5 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(4).Value = CType(p5,String)
+			End If
+			If (p6 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(5).Value = CType(p6,String)
+			End If
+			If (p7 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(6).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(6).Value = CType(p7,String)
+			End If
+			If (p8 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(7).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(7).Value = CType(p8,String)
+			End If
+			If (p9 Is Nothing) Then
+				Me.Adapter.InsertCommand.Parameters(8).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.InsertCommand.Parameters(8).Value = CType(p9,String)
+			End If
+			If (p10.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(9).Value = CType(p10.Value,Integer)
+			Else
+				Me.Adapter.InsertCommand.Parameters(9).Value = Global.System.DBNull.Value
+			End If
+			If (p11.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(10).Value = CType(p11.Value,Integer)
+			Else
+				Me.Adapter.InsertCommand.Parameters(10).Value = Global.System.DBNull.Value
+			End If
+			If (p12.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(11).Value = CType(p12.Value,Decimal)
+			Else
+				Me.Adapter.InsertCommand.Parameters(11).Value = Global.System.DBNull.Value
+			End If
+			If (p13.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(12).Value = CType(p13.Value,Decimal)
+			Else
+				Me.Adapter.InsertCommand.Parameters(12).Value = Global.System.DBNull.Value
+			End If
+			If (p14.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(13).Value = CType(p14.Value,Integer)
+			Else
+				Me.Adapter.InsertCommand.Parameters(13).Value = Global.System.DBNull.Value
+			End If
+			If (p15.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(14).Value = CType(p15.Value,Integer)
+			Else
+				Me.Adapter.InsertCommand.Parameters(14).Value = Global.System.DBNull.Value
+			End If
+			If (p16.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(15).Value = CType(p16.Value,Date)
+			Else
+				Me.Adapter.InsertCommand.Parameters(15).Value = Global.System.DBNull.Value
+			End If
+			If (p17.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(16).Value = CType(p17.Value,Integer)
+			Else
+				Me.Adapter.InsertCommand.Parameters(16).Value = Global.System.DBNull.Value
+			End If
+			If (p18.HasValue = true) Then
+				Me.Adapter.InsertCommand.Parameters(17).Value = CType(p18.Value,Date)
+			Else
+				Me.Adapter.InsertCommand.Parameters(17).Value = Global.System.DBNull.Value
+			End If
+			Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+			If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+						<> Global.System.Data.ConnectionState.Open) Then
+				Me.Adapter.InsertCommand.Connection.Open
+			End If
+			Try 
+				Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+				Return returnValue
+			Finally
+				If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+					Me.Adapter.InsertCommand.Connection.Close
+				End If
+			End Try
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+		Public Overloads Overridable Function Update( _
+					ByVal p1 As String,  _
+					ByVal p2 As String,  _
+					ByVal p3 As String,  _
+					ByVal p4 As String,  _
+					ByVal p5 As String,  _
+					ByVal p6 As String,  _
+					ByVal p7 As String,  _
+					ByVal p8 As String,  _
+					ByVal p9 As String,  _
+					ByVal p10 As Global.System.Nullable(Of Integer),  _
+					ByVal p11 As Global.System.Nullable(Of Integer),  _
+					ByVal p12 As Global.System.Nullable(Of Decimal),  _
+					ByVal p13 As Global.System.Nullable(Of Decimal),  _
+					ByVal p14 As Global.System.Nullable(Of Integer),  _
+					ByVal p15 As Global.System.Nullable(Of Integer),  _
+					ByVal p16 As Global.System.Nullable(Of Date),  _
+					ByVal p17 As Global.System.Nullable(Of Integer),  _
+					ByVal p18 As Global.System.Nullable(Of Date),  _
+					ByVal p19 As Integer,  _
+					ByVal p21 As String,  _
+					ByVal p23 As String,  _
+					ByVal p25 As String,  _
+					ByVal p27 As String,  _
+					ByVal p29 As String,  _
+					ByVal p31 As String,  _
+					ByVal p33 As String,  _
+					ByVal p35 As String,  _
+					ByVal p37 As String,  _
+					ByVal p39 As Global.System.Nullable(Of Integer),  _
+					ByVal p41 As Global.System.Nullable(Of Integer),  _
+					ByVal p43 As Global.System.Nullable(Of Decimal),  _
+					ByVal p45 As Global.System.Nullable(Of Decimal),  _
+					ByVal p47 As Global.System.Nullable(Of Integer),  _
+					ByVal p49 As Global.System.Nullable(Of Integer),  _
+					ByVal p51 As Global.System.Nullable(Of Date),  _
+					ByVal p53 As Global.System.Nullable(Of Integer),  _
+					ByVal p55 As Global.System.Nullable(Of Date)) As Integer
+			If (p1 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(0).Value = CType(p1,String)
+			End If
+			If (p2 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(1).Value = CType(p2,String)
+			End If
+			If (p3 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(2).Value = CType(p3,String)
+			End If
+			If (p4 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(3).Value = CType(p4,String)
+			End If
+			If (p5 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(4).Value = CType(p5,String)
+			End If
+			If (p6 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(5).Value = CType(p6,String)
+			End If
+			If (p7 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(6).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(6).Value = CType(p7,String)
+			End If
+			If (p8 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(7).Value = CType(p8,String)
+			End If
+			If (p9 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(8).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(8).Value = CType(p9,String)
+			End If
+			If (p10.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(9).Value = CType(p10.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
+			End If
+			If (p11.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(10).Value = CType(p11.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
+			End If
+			If (p12.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(p12.Value,Decimal)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(11).Value = Global.System.DBNull.Value
+			End If
+			If (p13.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(12).Value = CType(p13.Value,Decimal)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
+			End If
+			If (p14.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(13).Value = CType(p14.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(13).Value = Global.System.DBNull.Value
+			End If
+			If (p15.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(14).Value = CType(p15.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(14).Value = Global.System.DBNull.Value
+			End If
+			If (p16.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(15).Value = CType(p16.Value,Date)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(15).Value = Global.System.DBNull.Value
+			End If
+			If (p17.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(16).Value = CType(p17.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(16).Value = Global.System.DBNull.Value
+			End If
+			If (p18.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(17).Value = CType(p18.Value,Date)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(17).Value = Global.System.DBNull.Value
+			End If
+			Me.Adapter.UpdateCommand.Parameters(18).Value = CType(p19,Integer)
+			If (p21 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(19).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(20).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(19).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(20).Value = CType(p21,String)
+			End If
+			If (p23 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(21).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(22).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(21).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(22).Value = CType(p23,String)
+			End If
+			If (p25 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(23).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(24).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(23).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(24).Value = CType(p25,String)
+			End If
+			If (p27 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(25).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(26).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(25).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(26).Value = CType(p27,String)
+			End If
+			If (p29 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(27).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(28).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(27).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(28).Value = CType(p29,String)
+			End If
+			If (p31 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(29).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(30).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(29).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(30).Value = CType(p31,String)
+			End If
+			If (p33 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(31).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(32).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(31).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(32).Value = CType(p33,String)
+			End If
+			If (p35 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(33).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(34).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(33).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(34).Value = CType(p35,String)
+			End If
+			If (p37 Is Nothing) Then
+				Me.Adapter.UpdateCommand.Parameters(35).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(36).Value = Global.System.DBNull.Value
+			Else
+				Me.Adapter.UpdateCommand.Parameters(35).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(36).Value = CType(p37,String)
+			End If
+			If (p39.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(37).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(38).Value = CType(p39.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(37).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(38).Value = Global.System.DBNull.Value
+			End If
+			If (p41.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(39).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(40).Value = CType(p41.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(39).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(40).Value = Global.System.DBNull.Value
+			End If
+			If (p43.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(41).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(42).Value = CType(p43.Value,Decimal)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(41).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(42).Value = Global.System.DBNull.Value
+			End If
+			If (p45.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(43).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(44).Value = CType(p45.Value,Decimal)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(43).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(44).Value = Global.System.DBNull.Value
+			End If
+			If (p47.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(45).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(46).Value = CType(p47.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(45).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(46).Value = Global.System.DBNull.Value
+			End If
+			If (p49.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(47).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(48).Value = CType(p49.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(47).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(48).Value = Global.System.DBNull.Value
+			End If
+			If (p51.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(49).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(50).Value = CType(p51.Value,Date)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(49).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(50).Value = Global.System.DBNull.Value
+			End If
+			If (p53.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(51).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(52).Value = CType(p53.Value,Integer)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(51).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(52).Value = Global.System.DBNull.Value
+			End If
+			If (p55.HasValue = true) Then
+				Me.Adapter.UpdateCommand.Parameters(53).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(54).Value = CType(p55.Value,Date)
+			Else
+				Me.Adapter.UpdateCommand.Parameters(53).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(54).Value = Global.System.DBNull.Value
+			End If
+			Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+			If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+						<> Global.System.Data.ConnectionState.Open) Then
+				Me.Adapter.UpdateCommand.Connection.Open
+			End If
+			Try 
+				Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+				Return returnValue
+			Finally
+				If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+					Me.Adapter.UpdateCommand.Connection.Close
+				End If
+			End Try
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+		 Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, false)>  _
+		Public Overloads Overridable Function InsertQuerylaborsync(ByVal laborId As Integer, ByVal LaborName As String, ByVal pphTaxId As Global.System.Nullable(Of Integer)) As Integer
+			Dim command As Global.MySql.Data.MySqlClient.MySqlCommand = Me.CommandCollection(2)
+			command.Parameters(0).Value = CType(laborId,Integer)
+			If (LaborName Is Nothing) Then
+				command.Parameters(1).Value = Global.System.DBNull.Value
+			Else
+				command.Parameters(1).Value = CType(LaborName,String)
+			End If
+			If (pphTaxId.HasValue = true) Then
+				command.Parameters(2).Value = CType(pphTaxId.Value,Integer)
+			Else
+				command.Parameters(2).Value = Global.System.DBNull.Value
+			End If
+			Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+			If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+						<> Global.System.Data.ConnectionState.Open) Then
+				command.Connection.Open
+			End If
+			Dim returnValue As Integer
+			Try 
+				returnValue = command.ExecuteNonQuery
+			Finally
+				If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+					command.Connection.Close
+				End If
+			End Try
+			Return returnValue
+		End Function
+		
+		<Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+		 Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+		 Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+		Public Overloads Overridable Function ScalarQueryMaxLaborId() As Object
+			Dim command As Global.MySql.Data.MySqlClient.MySqlCommand = Me.CommandCollection(3)
+			Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
+			If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
+						<> Global.System.Data.ConnectionState.Open) Then
+				command.Connection.Open
+			End If
+			Dim returnValue As Object
+			Try 
+				returnValue = command.ExecuteScalar
+			Finally
+				If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+					command.Connection.Close
+				End If
+			End Try
+			If ((returnValue Is Nothing)  _
+						OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
+				Return Nothing
+			Else
+				Return CType(returnValue,Object)
+			End If
+		End Function
+	End Class
+	
+End Namespace
