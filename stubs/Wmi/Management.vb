@@ -1,0 +1,56 @@
+' Stands in for the .NET Framework's System.Management (WMI queries), whose
+' ManagementObjectSearcher.Get throws NotImplementedException under Mono.
+' Devices are read from what Linux exposes in /sys/bus/usb/devices.
+Namespace System.Management
+
+    Public Class ManagementObjectSearcher
+        Private ReadOnly query As String
+
+        Public Sub New(queryString As String)
+            query = queryString
+        End Sub
+
+        ' Win32_PnPEntity and Win32_PnPSignedDriver: one object per USB device.
+        Public Function [Get]() As ManagementObjectCollection
+            Dim result As New ManagementObjectCollection()
+            Dim words = query.Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries)
+            Dim at = Array.FindIndex(words, Function(w) w.Equals("from", StringComparison.OrdinalIgnoreCase))
+            If at < 0 OrElse at + 1 >= words.Length Then Return result
+            Dim wmiClass = words(at + 1)
+            If Not (wmiClass.Equals("Win32_PnPEntity", StringComparison.OrdinalIgnoreCase) OrElse
+                    wmiClass.Equals("Win32_PnPSignedDriver", StringComparison.OrdinalIgnoreCase)) Then Return result
+
+            Const usb = "/sys/bus/usb/devices"
+            If Not Directory.Exists(usb) Then Return result
+            For Each dev In Directory.GetDirectories(usb)
+                ' interfaces (1-1:1.0) have no idVendor; devices do
+                If Not File.Exists(Path.Combine(dev, "idVendor")) Then Continue For
+                Dim item As New ManagementBaseObject()
+                Dim m = Path.Combine(dev, "manufacturer")
+                item.properties("Manufacturer") = If(File.Exists(m), File.ReadAllText(m).Trim(), Nothing)
+                result.items.Add(item)
+            Next
+            Return result
+        End Function
+    End Class
+
+    Public Class ManagementObjectCollection
+        Implements IEnumerable
+        Friend ReadOnly items As New List(Of ManagementBaseObject)
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return items.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class ManagementBaseObject
+        Friend ReadOnly properties As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+
+        Default Public ReadOnly Property Item(propertyName As String) As Object
+            Get
+                Return properties(propertyName)
+            End Get
+        End Property
+    End Class
+
+End Namespace
