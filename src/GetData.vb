@@ -29,7 +29,7 @@ Public Class GetData
     ''' </summary>
     Dim laborId, unloadingCostId, vehicleId, vendorhandlingId, vendorHandlingCostId, vendorId, freightId, freightCostId, contractId, stockpileContractId, userId, surattugasId, mutasiId, shipmentId, salesId As Integer
     Dim ini As Integer = 0
-    Public host As String = "203.0.113.10"
+    Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
     Public userssh As String = "syncuser"
     Public passh As String = "CHANGE_ME"
@@ -95,7 +95,7 @@ Public Class GetData
 
 
         Try
-            Return My.Computer.Network.Ping("203.0.113.10")
+            Return My.Computer.Network.Ping(My.Settings.SshHost)
         Catch
             Return False
         End Try
@@ -1304,7 +1304,7 @@ Public Class GetData
         End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Me.connectionInfo = New PasswordConnectionInfo("203.0.113.10", 8181, "syncuser", "CHANGE_ME")
+        Me.connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, "syncuser", "CHANGE_ME")
         Me.connectionInfo.Timeout = TimeSpan.FromSeconds(30)
         Me.client = New SshClient(Me.connectionInfo)
 

@@ -14,7 +14,7 @@ Public Class Login
     Public connection2 As String = "port=3305;server=127.0.0.1;user id=root;database=syriria;SslMode=None"
     Public connection As String = "server=127.0.0.1;user id = root; database = evbezo_inventory;password = <DB_PASSWORD>;SslMode=None"
     Public connection3 As String = "server=127.0.0.1;user id = root; database = evbezo_inventory;password = <DB_PASSWORD>"
-    Public localip As String = "10.15.14.54"
+    Public localip As String = My.Settings.CentralDbHost
 
 
     Public userId As String
@@ -50,13 +50,13 @@ Public Class Login
     End Sub
     Public Function HaveInternetConnection() As Boolean
         Try
-            Return My.Computer.Network.Ping("203.0.113.10")
+            Return My.Computer.Network.Ping(My.Settings.SshHost)
         Catch
             Return False
         End Try
     End Function
     Private Function loginSsh()
-        connectionInfo = New PasswordConnectionInfo("203.0.113.10", 8181, "adminjatim", "<SSH_PASSWORD>")
+        connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, "adminjatim", "<SSH_PASSWORD>")
         connectionInfo.Timeout = System.TimeSpan.FromSeconds(30)
         client = New SshClient(connectionInfo)
         client.Connect()

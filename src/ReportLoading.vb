@@ -20,7 +20,7 @@ Public Class ReportLoading
     Public sshClient As SshClient
     Private sshConnectionInfo As PasswordConnectionInfo
     'setingan awal ssh
-    Public host As String = "203.0.113.10"
+    Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
     Public userssh As String = "scaleadmin"
     Public passh As String = "<ssh-password>"
@@ -44,7 +44,7 @@ Public Class ReportLoading
         If client.IsConnected Then
             ' Local port 3306 is forwarded through the SSH server. If another program already
             ' listens on that port, Start fails.
-            portfw = New ForwardedPortLocal("127.0.0.1", 3306, "10.15.14.54", 3306)
+            portfw = New ForwardedPortLocal("127.0.0.1", 3306, My.Settings.CentralDbHost, 3306)
             client.AddForwardedPort(portfw)
             Try
                 portfw.Start()

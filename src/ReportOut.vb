@@ -16,7 +16,7 @@ Public Class ReportOut
     Public sshClient As SshClient
     Dim sshConnectionInfo As PasswordConnectionInfo
 
-    Public host As String = "203.0.113.10"
+    Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
     Public userssh As String = "sshuser"
     Public passh As String = "<ssh-password>"

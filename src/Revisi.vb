@@ -19,7 +19,7 @@ Public Class Revisi
     Dim freightId, freightCostId, contractId, stockpileContractId, userId As Integer
     Dim surattugasId, shipmentId, salesId As Integer
     Dim ini As Integer = 0
-    Public host As String = "203.0.113.10"
+    Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
     Public userssh As String = "SSH_USER_PLACEHOLDER"
     Public passh As String = "SSH_PASSWORD_PLACEHOLDER"
@@ -41,7 +41,7 @@ Public Class Revisi
         End Try
 
         If client.IsConnected Then
-            portfw = New ForwardedPortLocal("127.0.0.1", 3306, "10.15.14.54", 3306)
+            portfw = New ForwardedPortLocal("127.0.0.1", 3306, My.Settings.CentralDbHost, 3306)
             client.AddForwardedPort(portfw)
             Try
                 portfw.Start()

@@ -35,7 +35,7 @@ Public Class RevisiTiket
 
     'Checking DO/DP
     Dim ini As Integer = 0
-    Public host As String = "203.0.113.10"
+    Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
     Public userssh As String = "tunneluser"
     Public passh As String = "<ssh-password>"
@@ -86,7 +86,7 @@ Public Class RevisiTiket
         If client.IsConnected Then
             ' Data access goes through this forward, so it must be running before FillByID below
             ' and before the checks in Submit.
-            portfw = New ForwardedPortLocal("127.0.0.1", 3306, "10.15.14.54", 3306)
+            portfw = New ForwardedPortLocal("127.0.0.1", 3306, My.Settings.CentralDbHost, 3306)
             client.AddForwardedPort(portfw)
             Try
                 portfw.Start()

@@ -55,6 +55,7 @@ Partial Public Class Timbang
       Catch ex As Exception
       End Try
     End If
+    SerialEvents.Attach(SerialPort1)
 
     If HaveInternetConnection() = True Then
       connectionInfo = New Renci.SshNet.PasswordConnectionInfo(GetData.host, GetData.hostport, GetData.userssh, GetData.passh)
@@ -95,7 +96,7 @@ Partial Public Class Timbang
   Public Function HaveInternetConnection() As Boolean
     Dim Result As Boolean
     Try
-      Result = My.Computer.Network.Ping("203.0.113.10")
+      Result = My.Computer.Network.Ping(My.Settings.SshHost)
     Catch
       Result = False
     End Try

@@ -81,6 +81,7 @@ Public Class TimbangOut
 
             End Try
         End If
+        SerialEvents.Attach(SerialPort1)
         con.Close()
 
         'timbangan detail ending
@@ -167,7 +168,7 @@ Public Class TimbangOut
 
     Private Function HaveInternetConnection() As Boolean
         Try
-            Return My.Computer.Network.Ping("203.0.113.10")
+            Return My.Computer.Network.Ping(My.Settings.SshHost)
         Catch
             Return False
         End Try
