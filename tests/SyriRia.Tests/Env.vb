@@ -24,6 +24,11 @@ Public Class Env
 
     Public Shared Sub Start()
         If started Then Return
+        ' Mono reads the settings from the entry program's config, here the test runner's, so the
+        ' shipped App.config's settings are applied by hand.
+        For Each setting In XDocument.Load(Path.Combine(Root, "src", "App.config")).Descendants("setting")
+            SyriRia.My.MySettings.Default(setting.@name) = setting.<value>.Value
+        Next
         Sh("tools/localdb", Path.Combine(Dir, "localdb"))
         Sh("stubs/central/start", Path.Combine(Dir, "central"))
         Reload(LocalDb.Replace("database=syriria;", ""), "syriria", "src/syriria.sql")
