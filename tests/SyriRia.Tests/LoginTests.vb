@@ -21,6 +21,37 @@ Public Class LoginTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' "PC 2" makes the weighing forms take their scale from option_timbangan row 2.
+    ''' </summary>
+    <Fact>
+    Public Sub Pc2TakesScaleRow2()
+        AddUser("dedi", "dua")
+        Env.Local("UPDATE option_timbangan SET com = @p0, br = 4800 WHERE id_opt = 2", Env.ScalePort)
+        Ui.Run(Sub()
+                   Dim login = Ui.Forms.Login
+                   login.Show()
+                   login.txtusername.Text = "dedi"
+                   login.txtpassword.Text = "dua"
+                   login.role_checkbox.Checked = True
+                   Ui.Click(login, "Button1_Click")
+                   Ui.Forms.Timbang.Show()
+                   Assert.Equal(4800, Ui.Forms.Timbang.SerialPort1.BaudRate)
+                   Ui.Forms.Timbang.Close()
+                   login.role_checkbox.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgram()
+        Ui.Run(Sub()
+                   Ui.Forms.Login.Show()
+                   Ui.Click(Ui.Forms.Login, "Button2_Click")
+                   Application.DoEvents()
+                   Assert.Empty(Application.OpenForms)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub WrongPasswordKeepsLogin()
         AddUser("sari", "benar")
