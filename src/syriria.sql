@@ -5,6 +5,8 @@
 -- and rates all fit it. Every id is an AUTO_INCREMENT primary key that also takes explicit values
 -- (GetData's sync inserts copy the server's ids). No foreign keys: the sync fills tables in any order.
 -- No user rows: each user's row comes from the server (GetData, user sync) or is inserted by hand.
+-- entry_date of contract, sales and shipment (NOT NULL) defaults to the insert time: GetData's
+-- sync inserts of those tables leave it out.
 
 CREATE DATABASE IF NOT EXISTS syriria DEFAULT CHARACTER SET utf8mb4;
 USE syriria;
@@ -31,7 +33,7 @@ CREATE TABLE IF NOT EXISTS contract (
   notes VARCHAR(200),
   company_id INT,
   entry_by INT,
-  entry_date DATETIME NOT NULL,
+  entry_date DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
   sync_by INT,
   sync_date DATETIME
 );
@@ -166,7 +168,7 @@ CREATE TABLE IF NOT EXISTS sales (
   peb_fp_date DATE,
   company_id INT,
   entry_by INT,
-  entry_date DATETIME NOT NULL,
+  entry_date DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
   sales_schedule_id INT,
   salesCode VARCHAR(100)
 );
@@ -184,7 +186,7 @@ CREATE TABLE IF NOT EXISTS shipment (
   shipment_status TINYINT(1),
   payment_id INT,
   entry_by INT,
-  entry_date DATETIME NOT NULL
+  entry_date DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
 );
 
 CREATE TABLE IF NOT EXISTS stockpile (
@@ -317,7 +319,8 @@ CREATE TABLE IF NOT EXISTS transaction_loading (
 
 -- Weighings (Timbang): truck_status 1 = weighed in, 2 = weighed out; sync_status 0 = not yet
 -- sent, 1 = sent to the server (GetData.sendData). The weigh-in insert sets no sync_status, so it
--- starts at 0.
+-- starts at 0. company_id and notim_status, which the weighing's insert and update leave out,
+-- default to 0: GetData.sendData writes both unquoted into its INSERT, where a NULL breaks it.
 CREATE TABLE IF NOT EXISTS transaction_timbangan (
   transaction_id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   slip_no VARCHAR(20),
@@ -363,12 +366,12 @@ CREATE TABLE IF NOT EXISTS transaction_timbangan (
   hc_payment_id INT,
   uc_payment_id INT,
   sync_status TINYINT(1) DEFAULT 0,
-  company_id INT,
+  company_id INT DEFAULT 0,
   entry_by INT,
   entry_date DATETIME,
   modify_by INT,
   modify_date DATETIME,
-  notim_status INT,
+  notim_status INT DEFAULT 0,
   truck_status INT NOT NULL,
   counter VARCHAR(15),
   transaction_in DATETIME,
