@@ -87,12 +87,14 @@ CREATE TABLE IF NOT EXISTS vehicle (
   vehicle_name VARCHAR(100)
 );
 
+-- price is INT: GetData.syncUnloadingCost hands it to a Nullable(Of Integer) parameter, which
+-- takes a boxed Int32 only.
 CREATE TABLE IF NOT EXISTS unloading_cost (
   unloading_cost_id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   vehicle_id INT,
   stockpile_id INT,
   currency_id INT,
-  price DECIMAL(20,4)
+  price INT
 );
 
 CREATE TABLE IF NOT EXISTS vendor_handling (
