@@ -1231,7 +1231,7 @@ Public Class GetData
             reader = cmd.ExecuteReader
             While (reader.Read)
 
-                ShipmentTableAdapter.UpdateQueryShipmentStatus(reader("shipment_status"), reader("sales_id"))
+                ShipmentTableAdapter.UpdateQueryShipmentStatus(reader("shipment_status"), reader("shipment_id"))
 
             End While
 
