@@ -27,7 +27,8 @@ Namespace Microsoft.Office.Interop.Excel
         End Sub
 
         ' Reads the first cell (Nothing when empty); writes every cell. A text with a leading
-        ' apostrophe is stored as text without it, as Excel does.
+        ' apostrophe is stored as text without it, and DBNull (a NULL from a data reader) leaves
+        ' the cell empty, as Excel does.
         Public Property Value As Object
             Get
                 Dim cell As Cell = Sheet.FindCell(Row1, Col1)
@@ -36,6 +37,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
             Set(v As Object)
                 If TypeOf v Is String AndAlso CStr(v).StartsWith("'") Then v = CStr(v).Substring(1)
+                If TypeOf v Is DBNull Then v = Nothing
                 For r As Integer = Row1 To Row2
                     For c As Integer = Col1 To Col2
                         Sheet.GetCell(r, c).Value = v
