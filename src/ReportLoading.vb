@@ -88,10 +88,10 @@ Public Class ReportLoading
                        & "WHERE   (user_id = @userId))) and truck_status=3 "
 
             cmd = New MySqlCommand(query, con)
-            ' The time of day is dropped. BETWEEN includes both ends, and a From date later than
-            ' To returns no rows.
+            ' The time of day is dropped, and the upper bound is the day after To at midnight, so the
+            ' To day's loadings are included. A From date later than To returns no rows.
             cmd.Parameters.AddWithValue("@dateFrom", DateTimePicker1.Value.Date.ToString("yyyy-MM-dd"))
-            cmd.Parameters.AddWithValue("@dateTo", DateTimePicker2.Value.Date.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@dateTo", DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd"))
             ' A user with no user_stockpile rows always gets an empty grid.
             cmd.Parameters.AddWithValue("@userId", Login.userId)
             adp.SelectCommand = cmd
