@@ -61,6 +61,17 @@ Public Class ReportLoading
         End If
     End Sub
 
+    ' The tunnel closes with the form, as in ReportOut, so local port 3306 is free for the next form.
+    Private Sub ReportLoading_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            portfw.Stop()
+            client.Disconnect()
+            client.Dispose()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' dt is reused across searches and Fill adds rows, so clearing keeps earlier results from
         ' piling up.
