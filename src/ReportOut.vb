@@ -30,6 +30,18 @@ Public Class ReportOut
         Catch ex As Exception
 
         End Try
+        ' The central Search goes through this tunnel (local port 3306); FormClosing and Export
+        ' close it.
+        connectionInfo = New PasswordConnectionInfo(host, hostport, userssh, passh)
+        client = New SshClient(connectionInfo)
+        Try
+            client.Connect()
+            portfw = New ForwardedPortLocal("127.0.0.1", 3306, My.Settings.CentralDbHost, 3306)
+            client.AddForwardedPort(portfw)
+            portfw.Start()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         Me.WindowState = FormWindowState.Maximized
 
     End Sub
