@@ -61,6 +61,17 @@ Public Class ReportLoading
         End If
     End Sub
 
+    ' The tunnel closes with the form, as in ReportOut, so local port 3306 is free for the next form.
+    Private Sub ReportLoading_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            portfw.Stop()
+            client.Disconnect()
+            client.Dispose()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' dt is reused across searches and Fill adds rows, so clearing keeps earlier results from
         ' piling up.
@@ -88,10 +99,10 @@ Public Class ReportLoading
                        & "WHERE   (user_id = @userId))) and truck_status=3 "
 
             cmd = New MySqlCommand(query, con)
-            ' The time of day is dropped. BETWEEN includes both ends, and a From date later than
-            ' To returns no rows.
+            ' The time of day is dropped, and the upper bound is the day after To at midnight, so the
+            ' To day's loadings are included. A From date later than To returns no rows.
             cmd.Parameters.AddWithValue("@dateFrom", DateTimePicker1.Value.Date.ToString("yyyy-MM-dd"))
-            cmd.Parameters.AddWithValue("@dateTo", DateTimePicker2.Value.Date.ToString("yyyy-MM-dd"))
+            cmd.Parameters.AddWithValue("@dateTo", DateTimePicker2.Value.Date.AddDays(1).ToString("yyyy-MM-dd"))
             ' A user with no user_stockpile rows always gets an empty grid.
             cmd.Parameters.AddWithValue("@userId", Login.userId)
             adp.SelectCommand = cmd
