@@ -385,6 +385,18 @@ Public Class TimbangOut
         Me.Hide()
     End Sub
 
+    Private Sub TimbangOut_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        ' Home shows the hidden form again without a new Load, so the port closed by CLOSE is
+        ' opened here.
+        If Me.Visible AndAlso Me.SerialPort1.IsOpen = False Then
+            Try
+                SerialPortOpen_timbangan()
+            Catch ex As Exception
+
+            End Try
+        End If
+    End Sub
+
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         If Shipment_codeComboBox.Text = "" Then
             MessageBox.Show("Please choose shipment code")
