@@ -29,6 +29,10 @@ Public Class Revisi
 
 
     Private Sub Revisi_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Report reopens this same form for each request, so the vendor and PO picked for the last
+        ' one are cleared.
+        vendorId = 0
+        stockpileContractId = 0
 
         connectionInfo = New PasswordConnectionInfo(host, hostport, userssh, passh) With {.Timeout = TimeSpan.FromSeconds(30)}
         client = New SshClient(connectionInfo)
@@ -189,8 +193,9 @@ Public Class Revisi
             Dim data As String
             Try
                 con.Open()
-                data = "select coalesce(count(1),0) as cnt from transaction where notim_status = 0 and `t_timbangan` in (select transaction_id from transaction_timbangan where slip = '" & 0 & "')"
+                data = "select coalesce(count(1),0) as cnt from transaction where notim_status = 0 and `t_timbangan` in (select transaction_id from transaction_timbangan where slip = @slip)"
                 cmd = New MySqlCommand(data, con)
+                cmd.Parameters.AddWithValue("@slip", SlipLabel1.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read()
                     cekslip = CType(reader(0), Integer)
