@@ -37,7 +37,7 @@ Public Class Home
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        RevisiTiket.Show()
+        RevisiTiket.ShowDialog()
     End Sub
 
     Private Sub Home_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
