@@ -79,9 +79,9 @@ Partial Public Class Timbang
                         laborId = Labor_nameComboBox.SelectedValue
                     End If
                     If Vendor_handling_codeComboBox.Text = "" Then
-                        laborId = 0
+                        handlingCostId = 0
                     Else
-                        laborId = Vendor_handling_codeComboBox.SelectedValue
+                        handlingCostId = Vendor_handling_codeComboBox.SelectedValue
                     End If
                     If Netto_weightTextBox.Text = "" Then
                         Netto_weightTextBox.Text = "0"

@@ -236,7 +236,7 @@ Partial Public Class Timbang
     ''' </summary>
     Private Sub Timbang_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If SerialPort1.IsOpen Then
-            SerialPortOpen_timbangan()
+            SerialPortClose_timbangan()
         End If
         Try
             If portfw.IsStarted Then
@@ -256,11 +256,11 @@ Partial Public Class Timbang
     End Sub
 
     ''' <summary>
-    ''' When CheckBox2 is checked, the mutasi choice is cleared and mutasiId becomes 0.
+    ''' When CheckBox3 is checked, the mutasi choice is cleared and mutasiId becomes 0.
     ''' </summary>
     Private Sub CheckBox3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
 
-        If CheckBox2.CheckState = CheckState.Checked Then
+        If CheckBox3.CheckState = CheckState.Checked Then
             mutasiComboBox1.Enabled = False
             mutasiComboBox1.SelectedIndex = -1
             mutasiId = 0
