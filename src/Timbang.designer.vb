@@ -911,7 +911,7 @@ Partial Class Timbang
         Me.Handling_cost_idLabel1.Name = "Handling_cost_idLabel1"
         Me.Handling_cost_idLabel1.Size = New System.Drawing.Size(89, 18)
         Me.Handling_cost_idLabel1.TabIndex = 59
-        Me.Handling_cost_idLabel1.Text = "Label1"
+        Me.Handling_cost_idLabel1.Text = ""
         '
         'Labor_idLabel1
         '
@@ -921,7 +921,7 @@ Partial Class Timbang
         Me.Labor_idLabel1.Name = "Labor_idLabel1"
         Me.Labor_idLabel1.Size = New System.Drawing.Size(89, 18)
         Me.Labor_idLabel1.TabIndex = 63
-        Me.Labor_idLabel1.Text = "Label1"
+        Me.Labor_idLabel1.Text = ""
         '
         'Button6
         '
@@ -1131,7 +1131,7 @@ Partial Class Timbang
         'PictureBox1
         '
         Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TrxBindingSource, "pic", True))
+        Me.PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.TrxBindingSource, "pic", True) With {.FormattingEnabled = True})
         Me.PictureBox1.Location = New System.Drawing.Point(1180, 517)
         Me.PictureBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.PictureBox1.Name = "PictureBox1"
