@@ -8,6 +8,10 @@ Public Class Form1
     Dim CAMARAS As New AForge.Video.DirectShow.VideoCaptureDeviceForm
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Timbang shows this same dialog for every truck: the photos of the last one go.
+        PictureBox1.Image = Nothing
+        PictureBox2.Image = Nothing
+        PictureBox3.Image = Nothing
         If CAMARAS.ShowDialog = DialogResult.OK Then
             CAMARA = CAMARAS.VideoDevice
             AddHandler CAMARA.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf CAPTURAR)
