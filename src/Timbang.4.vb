@@ -129,9 +129,9 @@ Partial Public Class Timbang
                                 Else
 
                                     If noSuratTugas = 0 Then
-                                        str = Freight_codeComboBox.SelectedValue
+                                        str = freightId
                                     ElseIf noSuratTugas = 1 Then
-                                        str = Freight_codeComboBox.SelectedValue
+                                        str = freightId
                                     Else
                                         If freight_id_val.Text = "" Then
                                             str = 0
