@@ -1161,6 +1161,7 @@ Partial Class Timbang
         'freight_id_val
         '
         Me.freight_id_val.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TrxBindingSource, "transaction_id", True))
+        Me.freight_id_val.CausesValidation = False
         Me.freight_id_val.Location = New System.Drawing.Point(116, 592)
         Me.freight_id_val.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.freight_id_val.Name = "freight_id_val"
