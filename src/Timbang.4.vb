@@ -79,9 +79,9 @@ Partial Public Class Timbang
                         laborId = Labor_nameComboBox.SelectedValue
                     End If
                     If Vendor_handling_codeComboBox.Text = "" Then
-                        laborId = 0
+                        handlingCostId = 0
                     Else
-                        laborId = Vendor_handling_codeComboBox.SelectedValue
+                        handlingCostId = Vendor_handling_codeComboBox.SelectedValue
                     End If
                     If Netto_weightTextBox.Text = "" Then
                         Netto_weightTextBox.Text = "0"
@@ -129,9 +129,9 @@ Partial Public Class Timbang
                                 Else
 
                                     If noSuratTugas = 0 Then
-                                        str = Freight_codeComboBox.SelectedValue
+                                        str = freightId
                                     ElseIf noSuratTugas = 1 Then
-                                        str = Freight_codeComboBox.SelectedValue
+                                        str = freightId
                                     Else
                                         If freight_id_val.Text = "" Then
                                             str = 0
