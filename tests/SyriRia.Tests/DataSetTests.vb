@@ -26,7 +26,7 @@ Public Class DataSetTests
         Dim trx As New trxTableAdapter()
         Env.Local("INSERT INTO user (user_id, user_name, password2, stockpile_id) VALUES (77, 'yard', 'x', 1)")
         Env.Local("INSERT INTO user_stockpile (user_id, stockpile_id) VALUES (77, 1)")
-        trx.InsertQuerytransaction(Nothing, Date.Today, Date.Today, "B 9 YRD", Nothing, Nothing, Nothing, Nothing, "", Nothing, 10000, 15000, 0, 0, "", "Andi", 0, 10000, 0, "A", 77, Date.Today, 1, "ST1", Date.Now, 1, "01YRD", Nothing, 0, Nothing, "yard", Nothing, "", Nothing, "")
+        trx.InsertQuerytransaction(Nothing, Date.Today, Date.Today, "B 9 YRD", Nothing, Nothing, Nothing, Nothing, "", Nothing, 10000, 15000, 0, 0, "", "Andi", 0, 10000, 0, "A", 77, Date.Today, 1, "ST1", Date.Now, 1, "YRD001", Nothing, 0, Nothing, "yard", Nothing, "", Nothing, "")
         Dim ds As New syririaDataSet()
         trx.FillBytruckStatus(ds.trx, 77)
         Assert.Equal("B 9 YRD", ds.trx.Single().vehicle_no)

@@ -45,7 +45,7 @@ Public Class ReportTests
         End If
         Env.Local("INSERT INTO transaction_timbangan (transaction_date, vehicle_no, vendor_id, driver, send_weight, bruto_weight, tarra_weight, netto_weight, " &
                   "entry_by, truck_status, slip, transaction_in, transaction_out, stockpile_id, pic_file_local) " &
-                  "VALUES (CURDATE(), @p0, @p1, 'Joko', @p2, @p2 + 5000, 5000, @p2, @p3, 2, CONCAT('S-', @p0), NOW(), NOW(), @p4, @p5)",
+                  "VALUES (CURDATE(), @p0, @p1, 'Joko', @p2, @p2 + 5000, 5000, @p2, @p3, 2, CONCAT('S-', @p0, '-001'), NOW(), NOW(), @p4, @p5)",
                   plate, vendorId, netto, userId, Stockpile, If(pic, DBNull.Value))
         Return CInt(Env.Local("SELECT MAX(transaction_id) FROM transaction_timbangan WHERE vehicle_no = @p0", plate).Rows(0)(0))
     End Function
@@ -133,7 +133,7 @@ Public Class ReportTests
                    Ui.Click(r, "Button2_Click")
                    r.Close()
                End Sub)
-        Assert.Contains("Slip         : S-PRN 2", lines)
+        Assert.Contains("Slip         : S-PRN 2-001", lines)
         Assert.Contains("Vendor       : CV Tiket", lines)
         Assert.Contains("Netto        : 2,500", lines)
     End Sub
