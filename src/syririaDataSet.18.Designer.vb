@@ -53,6 +53,7 @@ Partial Public Class syririaDataSet
             Me.columnentry_by = MyBase.Columns("entry_by")
             Me.columnentry_date = MyBase.Columns("entry_date")
             Me.columnsales_schedule_id = MyBase.Columns("sales_schedule_id")
+            Me.columnsalesCode = MyBase.Columns("salesCode")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -110,6 +111,8 @@ Partial Public Class syririaDataSet
             MyBase.Columns.Add(Me.columnentry_date)
             Me.columnsales_schedule_id = New Global.System.Data.DataColumn("sales_schedule_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsales_schedule_id)
+            Me.columnsalesCode = New Global.System.Data.DataColumn("salesCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsalesCode)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnsales_id}, true))
             Me.columnsales_id.AutoIncrement = true
             Me.columnsales_id.AutoIncrementSeed = -1

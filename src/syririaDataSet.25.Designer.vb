@@ -130,6 +130,14 @@ Partial Public Class syririaDataSet
             MyBase.Columns.Add(Me.columnpecah_slip)
             Me.columnuser_name = New Global.System.Data.DataColumn("user_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnuser_name)
+            Me.columnpic = New Global.System.Data.DataColumn("pic", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpic)
+            Me.columnpic_truck = New Global.System.Data.DataColumn("pic_truck", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpic_truck)
+            Me.columnpic_file_local = New Global.System.Data.DataColumn("pic_file_local", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpic_file_local)
+            Me.columnpic_truck_file_local = New Global.System.Data.DataColumn("pic_truck_file_local", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpic_truck_file_local)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransaction_id, Me.columnslip}, true))
             Me.columntransaction_id.AutoIncrement = true
             Me.columntransaction_id.AutoIncrementSeed = -1

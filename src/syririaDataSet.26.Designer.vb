@@ -67,6 +67,7 @@ Partial Public Class syririaDataSet
             Me.columnslip_out = MyBase.Columns("slip_out")
             Me.columndriver = MyBase.Columns("driver")
             Me.columnnl = MyBase.Columns("nl")
+            Me.columnpic_truck_loading = MyBase.Columns("pic_truck_loading")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -102,6 +103,8 @@ Partial Public Class syririaDataSet
             MyBase.Columns.Add(Me.columndriver)
             Me.columnnl = New Global.System.Data.DataColumn("nl", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnl)
+            Me.columnpic_truck_loading = New Global.System.Data.DataColumn("pic_truck_loading", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpic_truck_loading)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columntransaction_loading_id}, true))
             Me.columntransaction_loading_id.AutoIncrement = true
             Me.columntransaction_loading_id.AutoIncrementSeed = -1

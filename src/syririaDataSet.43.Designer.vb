@@ -101,12 +101,14 @@ Partial Public Class syririaDataSet
             cln.InitVars
             Return cln
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New stockpile_contractDataTable()
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columnstockpile_contract_id = MyBase.Columns("stockpile_contract_id")
@@ -116,7 +118,8 @@ Partial Public Class syririaDataSet
             Me.columnentry_by = MyBase.Columns("entry_by")
             Me.columnentry_date = MyBase.Columns("entry_date")
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
             Me.columnstockpile_contract_id = New Global.System.Data.DataColumn("stockpile_contract_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -138,17 +141,20 @@ Partial Public Class syririaDataSet
             Me.columnstockpile_contract_id.AllowDBNull = false
             Me.columnstockpile_contract_id.Unique = true
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New stockpile_contractRow(builder)
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(stockpile_contractRow)
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
@@ -156,7 +162,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent stockpile_contractRowChanged(Me, New stockpile_contractRowChangeEvent(CType(e.Row,stockpile_contractRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
@@ -164,7 +171,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent stockpile_contractRowChanging(Me, New stockpile_contractRowChangeEvent(CType(e.Row,stockpile_contractRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
@@ -172,7 +180,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent stockpile_contractRowDeleted(Me, New stockpile_contractRowChangeEvent(CType(e.Row,stockpile_contractRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
@@ -186,56 +195,106 @@ Partial Public Class syririaDataSet
         Inherits Global.System.Data.TypedTableBase(Of transactionRow)
         
         Private columntransaction_id As Global.System.Data.DataColumn
-                Private columnslip_no As Global.System.Data.DataColumn
-                Private columnslip_retur As Global.System.Data.DataColumn
-                Private columnslip_upload As Global.System.Data.DataColumn
-                Private columnproduct_id As Global.System.Data.DataColumn
-                Private columnstockpile_contract_id As Global.System.Data.DataColumn
-                Private columnshipment_id As Global.System.Data.DataColumn
-                Private columntransaction_date As Global.System.Data.DataColumn
-                Private columnloading_date As Global.System.Data.DataColumn
-                Private columnvehicle_no As Global.System.Data.DataColumn
-                Private columnlabor_id As Global.System.Data.DataColumn
-                Private columnunloading_cost_id As Global.System.Data.DataColumn
-                Private columnunloading_date As Global.System.Data.DataColumn
-                Private columnhandling_cost_id As Global.System.Data.DataColumn
-                Private columnfreight_cost_id As Global.System.Data.DataColumn
-                Private columnpermit_no As Global.System.Data.DataColumn
-                Private columndo_no As Global.System.Data.DataColumn
-                Private columntransaction_type As Global.System.Data.DataColumn
-                Private columnvendor_id As Global.System.Data.DataColumn
-                Private columnsend_weight As Global.System.Data.DataColumn
-                Private columnbruto_weight As Global.System.Data.DataColumn
-                Private columntarra_weight As Global.System.Data.DataColumn
-                Private columnnetto_weight As Global.System.Data.DataColumn
-                Private columnnotes As Global.System.Data.DataColumn
-                Private columndriver As Global.System.Data.DataColumn
-                Private columnhandling_quantity As Global.System.Data.DataColumn
-                Private columnfreight_quantity As Global.System.Data.DataColumn
-                Private columnquantity As Global.System.Data.DataColumn
-                Private columnshrink As Global.System.Data.DataColumn
-                Private columnfreight_price As Global.System.Data.DataColumn
-                Private columnunloading_price As Global.System.Data.DataColumn
-                Private columnunit_price As Global.System.Data.DataColumn
-                Private columninventory_value As Global.System.Data.DataColumn
-                Private columncust_tax_id As Global.System.Data.DataColumn
-                Private columncurah_tax_id As Global.System.Data.DataColumn
-                Private columnuc_tax_id As Global.System.Data.DataColumn
-                Private columnfc_tax_id As Global.System.Data.DataColumn
-                Private columndelivery_status As Global.System.Data.DataColumn
-                Private columnblock As Global.System.Data.DataColumn
-                Private columnpayment_id As Global.System.Data.DataColumn
-                Private columnfc_payment_id As Global.System.Data.DataColumn
-                Private columnhc_payment_id As Global.System.Data.DataColumn
-                Private columnuc_payment_id As Global.System.Data.DataColumn
-                Private columnsync_status As Global.System.Data.DataColumn
-                Private columncompany_id As Global.System.Data.DataColumn
-                Private columnentry_by As Global.System.Data.DataColumn
-                Private columnentry_date As Global.System.Data.DataColumn
-                Private columnmodify_by As Global.System.Data.DataColumn
-                Private columnmodify_date As Global.System.Data.DataColumn
-                Private columnnotim_status As Global.System.Data.DataColumn
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        Private columnslip_no As Global.System.Data.DataColumn
+        
+        Private columnslip_retur As Global.System.Data.DataColumn
+        
+        Private columnslip_upload As Global.System.Data.DataColumn
+        
+        Private columnproduct_id As Global.System.Data.DataColumn
+        
+        Private columnstockpile_contract_id As Global.System.Data.DataColumn
+        
+        Private columnshipment_id As Global.System.Data.DataColumn
+        
+        Private columntransaction_date As Global.System.Data.DataColumn
+        
+        Private columnloading_date As Global.System.Data.DataColumn
+        
+        Private columnvehicle_no As Global.System.Data.DataColumn
+        
+        Private columnlabor_id As Global.System.Data.DataColumn
+        
+        Private columnunloading_cost_id As Global.System.Data.DataColumn
+        
+        Private columnunloading_date As Global.System.Data.DataColumn
+        
+        Private columnhandling_cost_id As Global.System.Data.DataColumn
+        
+        Private columnfreight_cost_id As Global.System.Data.DataColumn
+        
+        Private columnpermit_no As Global.System.Data.DataColumn
+        
+        Private columndo_no As Global.System.Data.DataColumn
+        
+        Private columntransaction_type As Global.System.Data.DataColumn
+        
+        Private columnvendor_id As Global.System.Data.DataColumn
+        
+        Private columnsend_weight As Global.System.Data.DataColumn
+        
+        Private columnbruto_weight As Global.System.Data.DataColumn
+        
+        Private columntarra_weight As Global.System.Data.DataColumn
+        
+        Private columnnetto_weight As Global.System.Data.DataColumn
+        
+        Private columnnotes As Global.System.Data.DataColumn
+        
+        Private columndriver As Global.System.Data.DataColumn
+        
+        Private columnhandling_quantity As Global.System.Data.DataColumn
+        
+        Private columnfreight_quantity As Global.System.Data.DataColumn
+        
+        Private columnquantity As Global.System.Data.DataColumn
+        
+        Private columnshrink As Global.System.Data.DataColumn
+        
+        Private columnfreight_price As Global.System.Data.DataColumn
+        
+        Private columnunloading_price As Global.System.Data.DataColumn
+        
+        Private columnunit_price As Global.System.Data.DataColumn
+        
+        Private columninventory_value As Global.System.Data.DataColumn
+        
+        Private columncust_tax_id As Global.System.Data.DataColumn
+        
+        Private columncurah_tax_id As Global.System.Data.DataColumn
+        
+        Private columnuc_tax_id As Global.System.Data.DataColumn
+        
+        Private columnfc_tax_id As Global.System.Data.DataColumn
+        
+        Private columndelivery_status As Global.System.Data.DataColumn
+        
+        Private columnblock As Global.System.Data.DataColumn
+        
+        Private columnpayment_id As Global.System.Data.DataColumn
+        
+        Private columnfc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnhc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnuc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnsync_status As Global.System.Data.DataColumn
+        
+        Private columncompany_id As Global.System.Data.DataColumn
+        
+        Private columnentry_by As Global.System.Data.DataColumn
+        
+        Private columnentry_date As Global.System.Data.DataColumn
+        
+        Private columnmodify_by As Global.System.Data.DataColumn
+        
+        Private columnmodify_date As Global.System.Data.DataColumn
+        
+        Private columnnotim_status As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
@@ -244,7 +303,8 @@ Partial Public Class syririaDataSet
             Me.InitClass
             Me.EndInit
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             MyBase.New
@@ -261,314 +321,359 @@ Partial Public Class syririaDataSet
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
             Me.InitVars
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_returColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_retur
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_uploadColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_upload
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property product_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnproduct_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_contract_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_contract_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shipment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshipment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vehicle_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvehicle_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property labor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnlabor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property permit_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpermit_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property do_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndo_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_typeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_type
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property send_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsend_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property bruto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnbruto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property tarra_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntarra_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property netto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnetto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotes
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property driverColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndriver
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnquantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shrinkColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshrink
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unit_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunit_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property inventory_valueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columninventory_value
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property cust_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncust_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property curah_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncurah_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property delivery_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndelivery_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property blockColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnblock
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpayment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property hc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property sync_statusColumn() As Global.System.Data.DataColumn
             Get
@@ -612,6 +717,20 @@ Partial Public Class syririaDataSet
         End Sub
     End Class
     
+    Partial Public Class salesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of salesRow)
+        
+        Private columnsalesCode As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property salesCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsalesCode
+            End Get
+        End Property
+    End Class
+    
     Partial Public Class customerDataTable
         Inherits Global.System.Data.TypedTableBase(Of customerRow)
         
@@ -622,12 +741,14 @@ Partial Public Class syririaDataSet
             cln.InitVars
             Return cln
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New customerDataTable()
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columncustomer_id = MyBase.Columns("customer_id")
@@ -649,7 +770,8 @@ Partial Public Class syririaDataSet
             Me.columnsync_by = MyBase.Columns("sync_by")
             Me.columnsync_date = MyBase.Columns("sync_date")
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
             Me.columncustomer_id = New Global.System.Data.DataColumn("customer_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -695,17 +817,20 @@ Partial Public Class syririaDataSet
             Me.columncustomer_id.AllowDBNull = false
             Me.columncustomer_id.Unique = true
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New customerRow(builder)
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(customerRow)
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
@@ -713,7 +838,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent customerRowChanged(Me, New customerRowChangeEvent(CType(e.Row,customerRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
@@ -721,7 +847,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent customerRowChanging(Me, New customerRowChangeEvent(CType(e.Row,customerRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
@@ -729,7 +856,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent customerRowDeleted(Me, New customerRowChangeEvent(CType(e.Row,customerRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
@@ -754,89 +882,172 @@ Partial Public Class syririaDataSet
         Inherits Global.System.Data.TypedTableBase(Of trxRow)
         
         Private columntransaction_id As Global.System.Data.DataColumn
-                Private columnslip_no As Global.System.Data.DataColumn
-                Private columnslip_retur As Global.System.Data.DataColumn
-                Private columnslip_upload As Global.System.Data.DataColumn
-                Private columnproduct_id As Global.System.Data.DataColumn
-                Private columnstockpile_contract_id As Global.System.Data.DataColumn
-                Private columnshipment_id As Global.System.Data.DataColumn
-                Private columntransaction_date As Global.System.Data.DataColumn
-                Private columnloading_date As Global.System.Data.DataColumn
-                Private columnvehicle_no As Global.System.Data.DataColumn
-                Private columnlabor_id As Global.System.Data.DataColumn
-                Private columnunloading_cost_id As Global.System.Data.DataColumn
-                Private columnunloading_date As Global.System.Data.DataColumn
-                Private columnhandling_cost_id As Global.System.Data.DataColumn
-                Private columnfreight_cost_id As Global.System.Data.DataColumn
-                Private columnpermit_no As Global.System.Data.DataColumn
-                Private columndo_no As Global.System.Data.DataColumn
-                Private columntransaction_type As Global.System.Data.DataColumn
-                Private columnvendor_id As Global.System.Data.DataColumn
-                Private columnnotes As Global.System.Data.DataColumn
-                Private columndriver As Global.System.Data.DataColumn
-                Private columnhandling_quantity As Global.System.Data.DataColumn
-                Private columnfreight_quantity As Global.System.Data.DataColumn
-                Private columnquantity As Global.System.Data.DataColumn
-                Private columnshrink As Global.System.Data.DataColumn
-                Private columnfreight_price As Global.System.Data.DataColumn
-                Private columnunloading_price As Global.System.Data.DataColumn
-                Private columnunit_price As Global.System.Data.DataColumn
-                Private columninventory_value As Global.System.Data.DataColumn
-                Private columncust_tax_id As Global.System.Data.DataColumn
-                Private columncurah_tax_id As Global.System.Data.DataColumn
-                Private columnuc_tax_id As Global.System.Data.DataColumn
-                Private columnfc_tax_id As Global.System.Data.DataColumn
-                Private columndelivery_status As Global.System.Data.DataColumn
-                Private columnblock As Global.System.Data.DataColumn
-                Private columnpayment_id As Global.System.Data.DataColumn
-                Private columnfc_payment_id As Global.System.Data.DataColumn
-                Private columnhc_payment_id As Global.System.Data.DataColumn
-                Private columnuc_payment_id As Global.System.Data.DataColumn
-                Private columnsync_status As Global.System.Data.DataColumn
-                Private columncompany_id As Global.System.Data.DataColumn
-                Private columnentry_by As Global.System.Data.DataColumn
-                Private columnentry_date As Global.System.Data.DataColumn
-                Private columnmodify_by As Global.System.Data.DataColumn
-                Private columnmodify_date As Global.System.Data.DataColumn
-                Private columnnotim_status As Global.System.Data.DataColumn
-                Private columntruck_status As Global.System.Data.DataColumn
-                Private columntransaction_date2 As Global.System.Data.DataColumn
-                Private columnloading_date2 As Global.System.Data.DataColumn
-                Private columnentry_date2 As Global.System.Data.DataColumn
-                Private columnuser_name As Global.System.Data.DataColumn
-                Private columncontract_no As Global.System.Data.DataColumn
-                Private columnvendor_name As Global.System.Data.DataColumn
-                Private columntransaction_type2 As Global.System.Data.DataColumn
-                Private columnpo_no As Global.System.Data.DataColumn
-                Private columnstockpile_name As Global.System.Data.DataColumn
-                Private columnunloading_date2 As Global.System.Data.DataColumn
-                Private columnvehicle_name As Global.System.Data.DataColumn
-                Private columnfreight_code As Global.System.Data.DataColumn
-                Private columnfreight_cost As Global.System.Data.DataColumn
-                Private columnunloading_cost As Global.System.Data.DataColumn
-                Private columnvendor_handling_code As Global.System.Data.DataColumn
-                Private columnhandling_price As Global.System.Data.DataColumn
-                Private columnsales_no As Global.System.Data.DataColumn
-                Private columncustomer_name As Global.System.Data.DataColumn
-                Private columnno_surattugas As Global.System.Data.DataColumn
-                Private columnlabor_name As Global.System.Data.DataColumn
-                Private columnsend_weight As Global.System.Data.DataColumn
-                Private columnbruto_weight As Global.System.Data.DataColumn
-                Private columntarra_weight As Global.System.Data.DataColumn
-                Private columnnetto_weight As Global.System.Data.DataColumn
-                Private columnbalance As Global.System.Data.DataColumn
-                Private columntransaction_in As Global.System.Data.DataColumn
-                Private columntransaction_out As Global.System.Data.DataColumn
-                Private columnstockpile_id As Global.System.Data.DataColumn
-                Private columnslip As Global.System.Data.DataColumn
-                Private columnstockpile_address As Global.System.Data.DataColumn
-                Private columnfreight_supplier As Global.System.Data.DataColumn
-                Private columncounter As Global.System.Data.DataColumn
-                Private columnmutasi_id As Global.System.Data.DataColumn
-                Private columnpecah_slip As Global.System.Data.DataColumn
-                Private columnpecah_slip2 As Global.System.Data.DataColumn
-                Private columnpic As Global.System.Data.DataColumn
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        Private columnslip_no As Global.System.Data.DataColumn
+        
+        Private columnslip_retur As Global.System.Data.DataColumn
+        
+        Private columnslip_upload As Global.System.Data.DataColumn
+        
+        Private columnproduct_id As Global.System.Data.DataColumn
+        
+        Private columnstockpile_contract_id As Global.System.Data.DataColumn
+        
+        Private columnshipment_id As Global.System.Data.DataColumn
+        
+        Private columntransaction_date As Global.System.Data.DataColumn
+        
+        Private columnloading_date As Global.System.Data.DataColumn
+        
+        Private columnvehicle_no As Global.System.Data.DataColumn
+        
+        Private columnlabor_id As Global.System.Data.DataColumn
+        
+        Private columnunloading_cost_id As Global.System.Data.DataColumn
+        
+        Private columnunloading_date As Global.System.Data.DataColumn
+        
+        Private columnhandling_cost_id As Global.System.Data.DataColumn
+        
+        Private columnfreight_cost_id As Global.System.Data.DataColumn
+        
+        Private columnpermit_no As Global.System.Data.DataColumn
+        
+        Private columndo_no As Global.System.Data.DataColumn
+        
+        Private columntransaction_type As Global.System.Data.DataColumn
+        
+        Private columnvendor_id As Global.System.Data.DataColumn
+        
+        Private columnnotes As Global.System.Data.DataColumn
+        
+        Private columndriver As Global.System.Data.DataColumn
+        
+        Private columnhandling_quantity As Global.System.Data.DataColumn
+        
+        Private columnfreight_quantity As Global.System.Data.DataColumn
+        
+        Private columnquantity As Global.System.Data.DataColumn
+        
+        Private columnshrink As Global.System.Data.DataColumn
+        
+        Private columnfreight_price As Global.System.Data.DataColumn
+        
+        Private columnunloading_price As Global.System.Data.DataColumn
+        
+        Private columnunit_price As Global.System.Data.DataColumn
+        
+        Private columninventory_value As Global.System.Data.DataColumn
+        
+        Private columncust_tax_id As Global.System.Data.DataColumn
+        
+        Private columncurah_tax_id As Global.System.Data.DataColumn
+        
+        Private columnuc_tax_id As Global.System.Data.DataColumn
+        
+        Private columnfc_tax_id As Global.System.Data.DataColumn
+        
+        Private columndelivery_status As Global.System.Data.DataColumn
+        
+        Private columnblock As Global.System.Data.DataColumn
+        
+        Private columnpayment_id As Global.System.Data.DataColumn
+        
+        Private columnfc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnhc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnuc_payment_id As Global.System.Data.DataColumn
+        
+        Private columnsync_status As Global.System.Data.DataColumn
+        
+        Private columncompany_id As Global.System.Data.DataColumn
+        
+        Private columnentry_by As Global.System.Data.DataColumn
+        
+        Private columnentry_date As Global.System.Data.DataColumn
+        
+        Private columnmodify_by As Global.System.Data.DataColumn
+        
+        Private columnmodify_date As Global.System.Data.DataColumn
+        
+        Private columnnotim_status As Global.System.Data.DataColumn
+        
+        Private columntruck_status As Global.System.Data.DataColumn
+        
+        Private columntransaction_date2 As Global.System.Data.DataColumn
+        
+        Private columnloading_date2 As Global.System.Data.DataColumn
+        
+        Private columnentry_date2 As Global.System.Data.DataColumn
+        
+        Private columnuser_name As Global.System.Data.DataColumn
+        
+        Private columncontract_no As Global.System.Data.DataColumn
+        
+        Private columnvendor_name As Global.System.Data.DataColumn
+        
+        Private columntransaction_type2 As Global.System.Data.DataColumn
+        
+        Private columnpo_no As Global.System.Data.DataColumn
+        
+        Private columnstockpile_name As Global.System.Data.DataColumn
+        
+        Private columnunloading_date2 As Global.System.Data.DataColumn
+        
+        Private columnvehicle_name As Global.System.Data.DataColumn
+        
+        Private columnfreight_code As Global.System.Data.DataColumn
+        
+        Private columnfreight_cost As Global.System.Data.DataColumn
+        
+        Private columnunloading_cost As Global.System.Data.DataColumn
+        
+        Private columnvendor_handling_code As Global.System.Data.DataColumn
+        
+        Private columnhandling_price As Global.System.Data.DataColumn
+        
+        Private columnsales_no As Global.System.Data.DataColumn
+        
+        Private columncustomer_name As Global.System.Data.DataColumn
+        
+        Private columnno_surattugas As Global.System.Data.DataColumn
+        
+        Private columnlabor_name As Global.System.Data.DataColumn
+        
+        Private columnsend_weight As Global.System.Data.DataColumn
+        
+        Private columnbruto_weight As Global.System.Data.DataColumn
+        
+        Private columntarra_weight As Global.System.Data.DataColumn
+        
+        Private columnnetto_weight As Global.System.Data.DataColumn
+        
+        Private columnbalance As Global.System.Data.DataColumn
+        
+        Private columntransaction_in As Global.System.Data.DataColumn
+        
+        Private columntransaction_out As Global.System.Data.DataColumn
+        
+        Private columnstockpile_id As Global.System.Data.DataColumn
+        
+        Private columnslip As Global.System.Data.DataColumn
+        
+        Private columnstockpile_address As Global.System.Data.DataColumn
+        
+        Private columnfreight_supplier As Global.System.Data.DataColumn
+        
+        Private columncounter As Global.System.Data.DataColumn
+        
+        Private columnmutasi_id As Global.System.Data.DataColumn
+        
+        Private columnpecah_slip As Global.System.Data.DataColumn
+        
+        Private columnpecah_slip2 As Global.System.Data.DataColumn
+        
+        Private columnpic As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
@@ -845,7 +1056,8 @@ Partial Public Class syririaDataSet
             Me.InitClass
             Me.EndInit
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             MyBase.New
@@ -862,594 +1074,679 @@ Partial Public Class syririaDataSet
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
             Me.InitVars
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_returColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_retur
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_uploadColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_upload
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property product_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnproduct_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_contract_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_contract_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shipment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshipment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vehicle_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvehicle_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property labor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnlabor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property permit_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpermit_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property do_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndo_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_typeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_type
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotes
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property driverColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndriver
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnquantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shrinkColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshrink
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unit_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunit_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property inventory_valueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columninventory_value
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property cust_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncust_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property curah_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncurah_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property delivery_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndelivery_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property blockColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnblock
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpayment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property hc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property sync_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsync_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property company_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncompany_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notim_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotim_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property truck_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntruck_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property user_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuser_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property contract_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncontract_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_type2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_type2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property po_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpo_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vehicle_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvehicle_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_codeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_code
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_costColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_cost
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_costColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_cost
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_handling_codeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_handling_code
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property sales_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsales_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property customer_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncustomer_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property no_surattugasColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnno_surattugas
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property labor_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnlabor_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property send_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsend_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property bruto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnbruto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property tarra_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntarra_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property netto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnetto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property balanceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnbalance
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_inColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_in
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_outColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_out
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slipColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_addressColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_address
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_supplierColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_supplier
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property counterColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncounter
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property mutasi_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmutasi_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property pecah_slipColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpecah_slip
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property pecah_slip2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpecah_slip2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property picColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpic
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1457,39 +1754,48 @@ Partial Public Class syririaDataSet
                 Return Me.Rows.Count
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As trxRow
             Get
                 Return CType(Me.Rows(index),trxRow)
             End Get
         End Property
-                <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event trxRowChanging As trxRowChangeEventHandler
-                <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event trxRowChanged As trxRowChangeEventHandler
-                <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event trxRowDeleting As trxRowChangeEventHandler
-                <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event trxRowDeleted As trxRowChangeEventHandler
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Sub AddtrxRow(ByVal row As trxRow)
             Me.Rows.Add(row)
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As trxDataTable = CType(MyBase.Clone,trxDataTable)
             cln.InitVars
             Return cln
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New trxDataTable()
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columntransaction_id = MyBase.Columns("transaction_id")
@@ -1641,7 +1947,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent user_stockpileRowChanging(Me, New user_stockpileRowChangeEvent(CType(e.Row,user_stockpileRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
@@ -1649,7 +1956,8 @@ Partial Public Class syririaDataSet
                 RaiseEvent user_stockpileRowDeleted(Me, New user_stockpileRowChangeEvent(CType(e.Row,user_stockpileRow), e.Action))
             End If
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
@@ -1671,7 +1979,8 @@ Partial Public Class syririaDataSet
             Me.InitClass
             Me.EndInit
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
             MyBase.New
@@ -1688,412 +1997,471 @@ Partial Public Class syririaDataSet
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
             Me.InitVars
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_returColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_retur
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_uploadColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_upload
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property product_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnproduct_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_contract_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_contract_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shipment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshipment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vehicle_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvehicle_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property labor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnlabor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property permit_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpermit_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property do_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndo_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_typeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_type
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property send_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsend_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property bruto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnbruto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property tarra_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntarra_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property netto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnetto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotes
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property driverColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndriver
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnquantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shrinkColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshrink
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unit_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunit_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property inventory_valueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columninventory_value
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property cust_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncust_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property curah_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncurah_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property delivery_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndelivery_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property blockColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnblock
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpayment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property hc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property sync_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsync_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property company_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncompany_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notim_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotim_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property truck_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntruck_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property counterColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncounter
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_date2Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_date2
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property user_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuser_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property contract_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncontract_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_nameColumn() As Global.System.Data.DataColumn
             Get
@@ -2105,6 +2473,14 @@ Partial Public Class syririaDataSet
     Partial Public Class transaction_timbanganDataTable
         Inherits Global.System.Data.TypedTableBase(Of transaction_timbanganRow)
         
+        Private columnpic As Global.System.Data.DataColumn
+        
+        Private columnpic_truck As Global.System.Data.DataColumn
+        
+        Private columnpic_file_local As Global.System.Data.DataColumn
+        
+        Private columnpic_truck_file_local As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_noColumn() As Global.System.Data.DataColumn
@@ -2112,413 +2488,504 @@ Partial Public Class syririaDataSet
                 Return Me.columnslip_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_returColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_retur
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slip_uploadColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip_upload
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property product_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnproduct_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_contract_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_contract_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shipment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshipment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property loading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vehicle_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvehicle_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property labor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnlabor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_cost_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_cost_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property permit_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpermit_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property do_noColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndo_no
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_typeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_type
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property vendor_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnvendor_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property send_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsend_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property bruto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnbruto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property tarra_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntarra_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property netto_weightColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnetto_weight
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotes
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property driverColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndriver
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property handling_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhandling_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_quantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property quantityColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnquantity
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property shrinkColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnshrink
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property freight_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfreight_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unloading_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunloading_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property unit_priceColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnunit_price
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property inventory_valueColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columninventory_value
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property cust_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncust_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property curah_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncurah_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_tax_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_tax_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property delivery_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columndelivery_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property blockColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnblock
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpayment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property fc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnfc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property hc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnhc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property uc_payment_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuc_payment_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property sync_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnsync_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property company_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncompany_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property entry_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnentry_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_byColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_by
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property modify_dateColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmodify_date
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property notim_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnnotim_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property truck_statusColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntruck_status
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property counterColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columncounter
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_inColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_in
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property transaction_outColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columntransaction_out
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property stockpile_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnstockpile_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property slipColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnslip
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property mutasi_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnmutasi_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property ss_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnss_id
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property pecah_slipColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnpecah_slip
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property user_nameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnuser_name
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property picColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pic_truckColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic_truck
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pic_file_localColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic_file_local
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pic_truck_file_localColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic_truck_file_local
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2526,31 +2993,36 @@ Partial Public Class syririaDataSet
                 Return Me.Rows.Count
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As transaction_timbanganRow
             Get
                 Return CType(Me.Rows(index),transaction_timbanganRow)
             End Get
         End Property
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Sub Addtransaction_timbanganRow(ByVal row As transaction_timbanganRow)
             Me.Rows.Add(row)
         End Sub
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As transaction_timbanganDataTable = CType(MyBase.Clone,transaction_timbanganDataTable)
             cln.InitVars
             Return cln
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New transaction_timbanganDataTable()
         End Function
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
             Me.columntransaction_id = MyBase.Columns("transaction_id")
@@ -2613,6 +3085,10 @@ Partial Public Class syririaDataSet
             Me.columnss_id = MyBase.Columns("ss_id")
             Me.columnpecah_slip = MyBase.Columns("pecah_slip")
             Me.columnuser_name = MyBase.Columns("user_name")
+            Me.columnpic = MyBase.Columns("pic")
+            Me.columnpic_truck = MyBase.Columns("pic_truck")
+            Me.columnpic_file_local = MyBase.Columns("pic_file_local")
+            Me.columnpic_truck_file_local = MyBase.Columns("pic_truck_file_local")
         End Sub
     End Class
     
@@ -2627,6 +3103,20 @@ Partial Public Class syririaDataSet
         End Sub
     End Class
     
+    Partial Public Class transaction_loadingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of transaction_loadingRow)
+        
+        Private columnpic_truck_loading As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pic_truck_loadingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic_truck_loading
+            End Get
+        End Property
+    End Class
+    
     Partial Public Class transaction_loadingRow
         Inherits Global.System.Data.DataRow
         
@@ -2638,6 +3128,20 @@ Partial Public Class syririaDataSet
             MyBase.New(rb)
             Me.tabletransaction_loading = CType(Me.Table,transaction_loadingDataTable)
         End Sub
+    End Class
+    
+    Partial Public Class trxLoadingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of trxLoadingRow)
+        
+        Private columnpic_truck_loading As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property pic_truck_loadingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpic_truck_loading
+            End Get
+        End Property
     End Class
     
     Partial Public Class trxLoadingRow
