@@ -154,8 +154,8 @@ Public Class TimbangTests
     Public Sub LetterScannedOfflineComesFromTheLocalDatabase()
         Env.Local("INSERT INTO surattugas (no_surattugas, stockpile_contract_id, vehicle_no, supir, send_weight, status, kirim_entry_date, status_srtgs, counter) VALUES ('ST-2', 610, 'B 2 OF', 'Dedi', 25000, 'kirim', 1733054400000, 0, '61000002')")
         WithTimbang("timbang", Sub(t)
-                                   ' No answer from the SSH host: offline.
-                                   SyriRia.My.MySettings.Default("SshHost") = "192.0.2.1"
+                                   ' No ping reaches the broadcast address: offline, whatever network the machine has.
+                                   SyriRia.My.MySettings.Default("SshHost") = "255.255.255.255"
                                    Try
                                        ' A 20-character code: its last 8 characters are the letter.
                                        Scan(t, "Button2_Click", "ST-2/2024/1161000002")
