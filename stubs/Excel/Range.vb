@@ -38,10 +38,8 @@ Namespace Microsoft.Office.Interop.Excel
             Set(v As Object)
                 If TypeOf v Is String AndAlso CStr(v).StartsWith("'") Then v = CStr(v).Substring(1)
                 If TypeOf v Is DBNull Then v = Nothing
-                For r As Integer = Row1 To Row2
-                    For c As Integer = Col1 To Col2
-                        Sheet.GetCell(r, c).Value = v
-                    Next
+                For Each cell As Cell In StoredCells()
+                    cell.Value = v
                 Next
             End Set
         End Property
@@ -116,6 +114,15 @@ Namespace Microsoft.Office.Interop.Excel
             Sheet.Workbook.Application.SelectedRange = Me
         End Sub
 
+        ' The sheet's cells of this range, added to its store where they are not yet.
+        Friend Iterator Function StoredCells() As IEnumerable(Of Cell)
+            For r As Integer = Row1 To Row2
+                For c As Integer = Col1 To Col2
+                    Yield Sheet.GetCell(r, c)
+                Next
+            Next
+        End Function
+
         ' The cells one by one, row after row, each as a one-cell Range.
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Dim list As New List(Of Range)
@@ -137,10 +144,8 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public WriteOnly Property Bold As Boolean
             Set(v As Boolean)
-                For r As Integer = range.Row1 To range.Row2
-                    For c As Integer = range.Col1 To range.Col2
-                        range.Sheet.GetCell(r, c).Bold = v
-                    Next
+                For Each cell As Cell In range.StoredCells()
+                    cell.Bold = v
                 Next
             End Set
         End Property
@@ -156,10 +161,8 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public WriteOnly Property LineStyle As Object
             Set(v As Object)
-                For r As Integer = range.Row1 To range.Row2
-                    For c As Integer = range.Col1 To range.Col2
-                        range.Sheet.GetCell(r, c).LineStyle = v
-                    Next
+                For Each cell As Cell In range.StoredCells()
+                    cell.LineStyle = v
                 Next
             End Set
         End Property
