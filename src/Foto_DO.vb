@@ -11,6 +11,8 @@ Public Class Foto_DO
     Private Sub Foto_DO_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         con = New MySqlConnection
         con.ConnectionString = Login.connection2
+        ' Under Mono an empty ImageLocation keeps the last weighing's photo.
+        PicPictureBox.Image = Nothing
         Try
             con.Open()
             Dim str As String = "select * from transaction_timbangan where transaction_id=@transaction_id "

@@ -398,14 +398,10 @@ Public Class GetData
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            ' This Finally also stops the port forward and disposes the SSH client. After Get
-            ' Surat Tugas, the forward opened in GetData_Load is gone for the rest of this form's
-            ' life.
+            ' The port forward opened in GetData_Load stays up for the form's life;
+            ' GetData_FormClosing tears it down.
             con.Close()
             con.Dispose()
-            Me.portfw.Stop()
-            Me.client.Disconnect()
-            Me.client.Dispose()
         End Try
     End Sub
 
@@ -1416,8 +1412,7 @@ Public Class GetData
 
     ''' <summary>
     ''' Each teardown step has its own Try, so a failure in one step does not skip the others.
-    ''' Examples are portfw being Nothing after a failed connect, or the client already disposed by
-    ''' syncSuratTugas.
+    ''' An example is portfw being Nothing after a failed connect.
     ''' </summary>
     Private Sub GetData_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Try

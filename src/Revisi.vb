@@ -262,9 +262,8 @@ Public Class Revisi
 
                 End Try
                 con.Dispose()
-                ' Hiding does not raise FormClosing, so the tunnel stays open until the form is
-                ' closed.
-                Me.Hide()
+                ' Closes the dialog as Cancel does, so FormClosing tears the tunnel down.
+                Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
         End If
     End Sub

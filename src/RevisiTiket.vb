@@ -184,7 +184,7 @@ Public Class RevisiTiket
             con.Close()
         End Try
         con.Dispose()
-        Me.Hide()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

@@ -6,7 +6,9 @@
 -- (GetData's sync inserts copy the server's ids). No foreign keys: the sync fills tables in any order.
 -- No user rows: each user's row comes from the server (GetData, user sync) or is inserted by hand.
 -- entry_date of contract, sales and shipment (NOT NULL) defaults to the insert time: GetData's
--- sync inserts of those tables leave it out.
+-- sync inserts of those tables leave it out. For the same reason a synced vendor, labor and
+-- freight_cost row starts active (active 1) and a synced mutasi_header open (status 0), as the
+-- forms' lists ask; Update Mutasi and Get Freight's active refresh still set what the server says.
 
 CREATE DATABASE IF NOT EXISTS syriria DEFAULT CHARACTER SET utf8mb4;
 USE syriria;
@@ -100,7 +102,7 @@ CREATE TABLE IF NOT EXISTS freight_cost (
   entry_date DATETIME,
   modify_by INT,
   modify_date DATETIME,
-  active INT
+  active INT DEFAULT 1
 );
 
 CREATE TABLE IF NOT EXISTS labor (
@@ -118,7 +120,7 @@ CREATE TABLE IF NOT EXISTS labor (
   pph_tax_id INT,
   ppn DECIMAL(20,4),
   pph DECIMAL(20,4),
-  active INT,
+  active INT DEFAULT 1,
   entry_by INT,
   entry_date DATETIME,
   sync_by INT,
@@ -140,7 +142,7 @@ CREATE TABLE IF NOT EXISTS mutasi_header (
   stockpile_to INT,
   tanggal_mutasi DATE,
   keterangan TEXT,
-  status TINYINT
+  status TINYINT DEFAULT 0
 );
 
 CREATE TABLE IF NOT EXISTS sales (
@@ -388,8 +390,9 @@ CREATE TABLE IF NOT EXISTS transaction_timbangan (
   pic_truck_file_local VARCHAR(100)
 );
 
--- Revision requests (Revisi, RevisiTiket). None of their inserts sets sync_status, and
--- GetData.sendDataRevised sends the rows with sync_status = 0, so it starts at 0.
+-- Revision requests (Revisi, RevisiTiket). None of their inserts sets sync_status; both write
+-- the request centrally before the local copy, so that copy starts as sent (1) and
+-- GetData.sendDataRevised (which sends the rows with sync_status = 0) doesn't send it again.
 CREATE TABLE IF NOT EXISTS transaction_timbangan_rev (
   transaction_rev_id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   send_weight INT,
@@ -405,7 +408,7 @@ CREATE TABLE IF NOT EXISTS transaction_timbangan_rev (
   note VARCHAR(500),
   reject_note VARCHAR(500),
   slip VARCHAR(30),
-  sync_status INT DEFAULT 0,
+  sync_status INT DEFAULT 1,
   vendor_id VARCHAR(30),
   stockpile_contract_id VARCHAR(30),
   pecah_slip INT
@@ -474,7 +477,7 @@ CREATE TABLE IF NOT EXISTS vendor (
   pph_tax_id INT,
   ppn DECIMAL(20,4),
   pph DECIMAL(20,4),
-  active INT,
+  active INT DEFAULT 1,
   entry_by INT,
   entry_date DATETIME,
   sync_by INT,

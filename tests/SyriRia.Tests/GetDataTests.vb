@@ -38,7 +38,7 @@ Public Class GetDataTests
     Public Sub SendDataUploadsWeighingsLoadingsAndRevisionsAndMarksThemSynced()
         AddWeighing("GD-SEND-1", 4)
         Env.Local("INSERT INTO transaction_loading (bruto_weight, tara_weight, netto_weight, shipment_id, entry_by, entry_date, truck_status, sync, vehicle_no, transaction_in, transaction_out, slip_out, driver, nl) VALUES (30000, 9000, 21000, 3, 1, '2024-05-02 10:00:00', 2, 0, 'KT 9 GD', '2024-05-02 10:00:00', '2024-05-02 11:00:00', 'GD-OUT-1', 'Andi', 4)")
-        Env.Local("INSERT INTO transaction_timbangan_rev (send_weight, bruto_weight, tara_weight, netto_weight, shrink, driver, status, entry_by, entry_date, note, slip, vendor_id, stockpile_contract_id, pecah_slip) VALUES (10000, 18000, 8000, 10000, 0, 'Budi', 0, '1', '2024-05-03 08:00:00', 'tare fixed', 'GD-SEND-1', '4', '7', 0)")
+        Env.Local("INSERT INTO transaction_timbangan_rev (send_weight, bruto_weight, tara_weight, netto_weight, shrink, driver, status, entry_by, entry_date, note, slip, vendor_id, stockpile_contract_id, pecah_slip, sync_status) VALUES (10000, 18000, 8000, 10000, 0, 'Budi', 0, '1', '2024-05-03 08:00:00', 'tare fixed', 'GD-SEND-1', '4', '7', 0, 0)")
 
         OnGetData("Button1_Click_1")
 
@@ -112,6 +112,84 @@ Public Class GetDataTests
         Dim local = Env.Local("SELECT shipment_no, shipment_status FROM shipment WHERE shipment_id > @p0 ORDER BY shipment_id", last)
         Assert.Equal({"GD-A True", "GD-B False", "GD-C False"}, local.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & CBool(r(1))))
         Assert.Equal("GD-S", CStr(Env.Local("SELECT sales_no FROM sales WHERE sales_id = @p0", sales).Rows(0)(0)))
+    End Sub
+
+    Private Shared Function Texts(c As ComboBox) As String()
+        Return c.Items.Cast(Of Object).Select(Function(i) c.GetItemText(i)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' A vendor, its PO and freight, a labor and a mutasi brought by Get Contract, Get Freight, Get
+    ''' Labor and Get Mutasi show in Timbang's lists at once (the server sends no active flag).
+    ''' </summary>
+    <Fact>
+    Public Sub DownloadedRowsShowInTimbangsLists()
+        Const sp = 81
+        Dim v = Top("vendor", "vendor_id") + 1, c = Top("contract", "contract_id") + 1, sc = Top("stockpile_contract", "stockpile_contract_id") + 1
+        Dim f = Top("freight", "freight_id") + 1, fc = Top("freight_cost", "freight_cost_id") + 1, l = Top("labor", "labor_id") + 1, m = Top("mutasi_header", "mutasi_header_id") + 1
+        Env.Central("INSERT INTO vendor (vendor_id, vendor_code, vendor_name) VALUES (@p0, 'GDV', 'GD Unduh')", v)
+        Env.Central("INSERT INTO contract (contract_id, contract_type, po_no, contract_no, vendor_id) VALUES (@p0, 'P', 'GD-PO', 'GD-K', @p1)", c, v)
+        Env.Central("INSERT INTO stockpile_contract (stockpile_contract_id, stockpile_id, contract_id, quantity) VALUES (@p0, @p1, @p2, 0)", sc, sp, c)
+        Env.Central("INSERT INTO freight (freight_id, freight_code, freight_supplier, pph_tax_id, active) VALUES (@p0, 'GDF', 'GD Angkut', 1, 1)", f)
+        Env.Central("INSERT INTO freight_cost (freight_cost_id, freight_id, stockpile_id, vendor_id, active) VALUES (@p0, @p1, @p2, @p3, 1)", fc, f, sp, v)
+        Env.Central("INSERT INTO labor (labor_id, labor_name, pph_tax_id) VALUES (@p0, 'GD Buruh', 1)", l)
+        Env.Central("INSERT INTO mutasi_header (mutasi_header_id, kode_mutasi, total, stockpile_from, stockpile_to, tanggal_mutasi, keterangan, status) VALUES (@p0, 'GDM', 0, 61, @p1, CURDATE(), 'Unduh', 0)", m, sp)
+        Env.Local("INSERT INTO stockpile (stockpile_id, stockpile_code, stockpile_name) VALUES (@p0, 'G81', 'Unduh')", sp)
+        Env.Local("INSERT INTO user (user_name, password2, stockpile_id) VALUES ('unduh', 'pw', @p0)", sp)
+        Env.Local("INSERT INTO user_stockpile (user_id, stockpile_id) SELECT user_id, stockpile_id FROM user WHERE user_name = 'unduh'")
+
+        OnGetData("Button2_Click", "Button3_Click", "Button7_Click", "Button10_Click")
+
+        Ui.Run(Sub()
+                   Ui.Forms.Login.txtusername.Text = "unduh"
+                   Ui.Forms.Login.txtpassword.Text = "pw"
+                   Ui.Click(Ui.Forms.Login, "Button1_Click")
+                   Ui.Click(Ui.Forms.Home, "Button1_Click")
+                   Dim t = Ui.Forms.Timbang
+                   Try
+                       Assert.Contains("GD Buruh", Texts(t.Labor_nameComboBox))
+                       t.Stockpile_nameComboBox.SelectedIndex = 0
+                       Assert.Equal({"Unduh-GDM"}, Texts(t.mutasiComboBox1))
+                       Dim vendors As String() = Nothing
+                       Ui.Answer(Of VendorData)(Sub(d)
+                                                    vendors = d.VendorDataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
+                                                    d.VendorDataGridView.CurrentCell = d.VendorDataGridView.Rows(0).Cells(0)
+                                                    d.DialogResult = DialogResult.OK
+                                                End Sub)
+                       Ui.Click(t, "Button7_Click")
+                       Assert.Equal({"GDV - GD Unduh"}, vendors)
+                       Assert.Equal({"GD Angkut-GDV-GDF"}, Texts(t.Freight_codeComboBox))
+                   Finally
+                       t.Close()
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Get Surat Tugas keeps the form's tunnel: pressed twice, then Get Vehicle, each reaches the
+    ''' server. Without the server it shows the error and the form stays usable.
+    ''' </summary>
+    <Fact>
+    Public Sub GetSuratTugasKeepsTheTunnel()
+        Dim st = Top("surattugas", "idsurattugas") + 1, c = Top("vehicle", "vehicle_id") + 1
+        Env.Central("INSERT INTO surattugas (idsurattugas, no_surattugas, stockpile_contract_id, vehicle_no, supir, send_weight, status, print, kirim_entry_by, kirim_entry_date, terima_entry_by, terima_entry_date, status_srtgs, month, year, stockpile_code, counter, note, notetext) " &
+                    "VALUES (@p0, 'GD-ST', 1, 'KT 1 ST', 'Joko', 30000, 'kirim', 0, 1, 1733054400000, 1, 1733054400000, 0, 12, 2024, 'T61', 'GDST0001', '', '')", st)
+        Env.Central("INSERT INTO vehicle (vehicle_id, vehicle_name) VALUES (@p0, 'GD ST')", c)
+
+        OnGetData("Button11_Click", "Button11_Click", "Button5_Click")
+
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("connect"))
+        Assert.Equal(1, Value(Env.Local("SELECT COUNT(*) FROM surattugas WHERE idsurattugas = @p0", st)))
+        Assert.Equal(1, Value(Env.Local("SELECT COUNT(*) FROM vehicle WHERE vehicle_id = @p0", c)))
+
+        Ui.Run(Sub()
+                   Ui.Forms.GetData.hostport = 1
+                   Ui.Click(Ui.Forms.Home, "Button3_Click")
+                   Ui.Click(Ui.Forms.GetData, "Button11_Click")
+                   Assert.Equal("finish", Ui.Forms.GetData.Label1.Text)
+                   Ui.Forms.GetData.Close()
+               End Sub)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("Unable to connect"))
     End Sub
 
     <Fact>

@@ -177,31 +177,38 @@ Public Class ReportTests
         Assert.Equal({id}, loaded)
     End Sub
 
+    ''' <summary>DO shows the row's photo; for a row without one, after it, no photo.</summary>
     <Fact>
-    Public Sub ReportDoShowsTheRowsDoPhoto()
+    Public Sub ReportDoShowsTheRowsDoPhotoOrNone()
         LogIn()
         Dim photo = Path.Combine(Env.Dir, "do-dop1.png")
         Using b As New Bitmap(64, 48)
             b.Save(photo, Imaging.ImageFormat.Png)
         End Using
-        AddWeighing("DOP 1", 1000, Nothing, photo)
+        Dim withPhoto = AddWeighing("DOP 1", 1000, Nothing, photo)
+        Dim without = AddWeighing("DOP 2", 1000)
         Dim size As Size
+        Dim after As Image = New Bitmap(1, 1)
         Ui.Run(Sub()
                    Dim r = OpenForm(Of Report)("Button4_Click")
                    Search(r, "DOP")
-                   Ui.Answer(Of Foto_DO)(Sub(f)
-                                             ' The picture box loads the file in the background.
-                                             Dim until = Date.Now.AddSeconds(20)
-                                             Do While f.PicPictureBox.Image Is f.PicPictureBox.InitialImage AndAlso Date.Now < until
-                                                 Application.DoEvents()
-                                             Loop
-                                             size = f.PicPictureBox.Image.Size
-                                             f.Close()
-                                         End Sub)
-                   Ui.Click(r, "Button5_Click")
+                   For Each id In {withPhoto, without}
+                       r.TrxDataGridView.CurrentCell = r.TrxDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = id).Cells(0)
+                       Ui.Answer(Of Foto_DO)(Sub(f)
+                                                 ' The picture box loads the file in the background.
+                                                 Dim until = Date.Now.AddSeconds(If(id = withPhoto, 20, 2))
+                                                 Do While (f.PicPictureBox.Image Is Nothing OrElse f.PicPictureBox.Image Is f.PicPictureBox.InitialImage) AndAlso Date.Now < until
+                                                     Application.DoEvents()
+                                                 Loop
+                                                 If id = withPhoto Then size = f.PicPictureBox.Image.Size Else after = f.PicPictureBox.Image
+                                                 f.Close()
+                                             End Sub)
+                       Ui.Click(r, "Button5_Click")
+                   Next
                    r.Close()
                End Sub)
         Assert.Equal(New Size(64, 48), size)
+        Assert.Null(after)
     End Sub
 
     <Fact>

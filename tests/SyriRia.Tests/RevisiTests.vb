@@ -188,10 +188,15 @@ Public Class RevisiTests
                                        End Sub))
     End Sub
 
+    ''' <summary>
+    ''' Submit writes the request centrally and locally, closes the dialog and gives Report back;
+    ''' SendData doesn't send it a second time.
+    ''' </summary>
     <Fact>
     Public Sub SubmitSendsTheRevisionCentrallyAndLocally()
         Dim id = Weighing("RV-SUBMIT")
         Ui.Run(Sub()
+                   Ui.Forms.Report.Show()
                    OnRevisi(id, Sub(f)
                                     f.Tarra_weightTextBox.Text = "16,500"
                                     OnVendorData(Sub(v) ClickRow(v, 1))
@@ -202,9 +207,19 @@ Public Class RevisiTests
                                     Ui.Click(f, "Button3_Click")
                                 End Sub)
                    Assert.False(Ui.Forms.Revisi.Visible)
+                   Assert.True(Ui.Forms.Report.Enabled)
+                   Ui.Forms.Report.Close()
                End Sub)
         Assert.Equal({"Pengajuan revisi terkirim"}, Ui.Messages)
         Assert.False(Tunnel())
+        ' SendData doesn't send the request again (the tests' bare weighings and loadings stay unsent).
+        Env.Local("UPDATE transaction_timbangan SET sync_status = 1")
+        Env.Local("UPDATE transaction_loading SET sync = 1")
+        Ui.Run(Sub()
+                   Ui.Click(Ui.Forms.Home, "Button3_Click")
+                   Ui.Click(Ui.Forms.GetData, "Button1_Click_1")
+                   Ui.Forms.GetData.Close()
+               End Sub)
         For Each central In {True, False}
             Dim r = Rev(central, "RV-SUBMIT").Rows.Cast(Of DataRow).Single()
             Assert.Equal({"30000", "45000", "16500", "28500", "1500", "Udin", "0", "7", "tara salah", "702", "703", "1"},
@@ -217,12 +232,14 @@ Public Class RevisiTests
     Public Sub RevisiTiketSubmitSendsTheRevisionCentrallyAndLocally()
         Dim id = Weighing("RT-SUBMIT")
         Ui.Run(Sub()
+                   Ui.Forms.Home.Show()
                    OnRevisiTiket(id, Sub(t)
                                          t.Send_weightTextBox.Text = "29500"
                                          t.TextBox1.Text = "kirim salah"
                                          Ui.Click(t, "Button3_Click")
                                      End Sub)
                    Assert.False(Ui.Forms.RevisiTiket.Visible)
+                   Assert.True(Ui.Forms.Home.Enabled)
                End Sub)
         Assert.Equal({"Pengajuan revisi terkirim"}, Ui.Messages)
         Assert.False(Tunnel())
