@@ -8,9 +8,16 @@ Public Class PrintTicketLoading
         title = "TIKET LOADING"
     End Sub
 
+    ''' <summary>
+    ''' Set for the next showing to print this row instead of the local loading Home.trxLoadingId
+    ''' (ReportOut after its central Search, whose rows the local database lacks).
+    ''' </summary>
+    Public row As DataRow
+
     Protected Overrides Sub ReadTicket()
-        Dim trx As New syririaDataSetTableAdapters.trxLoadingTableAdapter
-        For Each r As DataRow In trx.GetDataBytrxLoadingId(Home.trxLoadingId).Rows
+        Dim rows As IEnumerable = If(row Is Nothing, New syririaDataSetTableAdapters.trxLoadingTableAdapter().GetDataBytrxLoadingId(Home.trxLoadingId).Rows, {row})
+        row = Nothing
+        For Each r As DataRow In rows
             lines.Add("Slip         : " & r("slip_out").ToString)
             lines.Add("Shipment     : " & r("shipment_code").ToString)
             lines.Add("No Kendaraan : " & r("vehicle_no").ToString)

@@ -27,11 +27,22 @@ Public Class ReportOut
             ' The shipment list is filtered by the logged-in user. A failure leaves the combo box
             ' empty without any message.
             Me.ShipmentTableAdapter.FillBytrx(Me.SyririaDataSet.shipment, CType(Login.userId, Integer?))
+            ' Under Mono the list shows its first item with no SelectedValue until one is picked.
+            Shipment_codeComboBox.SelectedIndex = 0
         Catch ex As Exception
 
         End Try
-        ' The central Search goes through this tunnel (local port 3306); FormClosing and Export
-        ' close it.
+        OpenTunnel()
+        Me.WindowState = FormWindowState.Maximized
+
+    End Sub
+
+    ''' <summary>
+    ''' The central Search goes through this tunnel (local port 3306); FormClosing and Export
+    ''' close it, and Search opens it again when it is down.
+    ''' </summary>
+    Private Sub OpenTunnel()
+        If portfw IsNot Nothing AndAlso portfw.IsStarted Then Return
         connectionInfo = New PasswordConnectionInfo(host, hostport, userssh, passh)
         client = New SshClient(connectionInfo)
         Try
@@ -42,11 +53,10 @@ Public Class ReportOut
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        Me.WindowState = FormWindowState.Maximized
-
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        OpenTunnel()
         ' Without clearing, each search would add its rows to those of the previous one.
         dt.Clear()
         Dim strsql As String
@@ -135,6 +145,8 @@ Public Class ReportOut
         ' CurrentRow is Nothing when the grid has no rows, and then this line throws. Cell 0 is
         ' transaction_loading_id.
         Home.trxLoadingId = TrxLoadingDataGridView.CurrentRow.Cells(0).Value.ToString
+        ' After the central Search the grid shows central rows, which the local database lacks.
+        If TrxLoadingDataGridView.DataSource Is dt Then PrintTicketLoading.row = CType(TrxLoadingDataGridView.CurrentRow.DataBoundItem, DataRowView).Row
         PrintTicketLoading.ShowDialog()
     End Sub
 

@@ -768,6 +768,7 @@ Partial Class TimbangOut
         'transaction_id_text
         '
         Me.transaction_id_text.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TrxLoadingBindingSource, "transaction_loading_id", True))
+        Me.transaction_id_text.CausesValidation = False
         Me.transaction_id_text.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.transaction_id_text.Location = New System.Drawing.Point(361, 487)
         Me.transaction_id_text.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)

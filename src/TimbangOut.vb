@@ -324,6 +324,10 @@ Public Class TimbangOut
                     path_pic_truck_loading_out = "C:\gambar_timbangan\loading\truck_out\not_found.png"
                 End If
                 reader.Close()
+                ' The last frame of the camera (Cam), when one was captured.
+                If BMP IsNot Nothing Then
+                    BMP.Save(path_pic_truck_loading_out, System.Drawing.Imaging.ImageFormat.Png)
+                End If
 
                 ' truck_status '2' marks the exit weighing, and sync is reset to '0' for this row.
                 Dim simpan As String = "UPDATE transaction_loading Set bruto_weight=@bruto_weight , netto_weight=@netto_weight , truck_status='2',sync='0',transaction_out=@transaction_out,pic_truck_loading=@pic_truck_loading WHERE transaction_loading_id =@transaction_loading_id "

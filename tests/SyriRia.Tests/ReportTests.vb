@@ -226,6 +226,7 @@ Public Class ReportTests
                End Sub)
     End Sub
 
+    ''' <summary>The central Search lists the loadings out, also after an Export.</summary>
     <Fact>
     Public Sub ReportOutSearchListsCentralLoadingsOut()
         LogIn()
@@ -234,7 +235,29 @@ Public Class ReportTests
                    Dim f = OpenForm(Of ReportOut)("Button6_Click")
                    Ui.Click(f, "Button1_Click")
                    Assert.Contains("ROC 1", Column(f.TrxLoadingDataGridView, 3))
+                   Ui.Click(f, "Button4_Click")
+                   ExcelRows()
+                   Ui.Click(f, "Button1_Click")
+                   Assert.Contains("ROC 1", Column(f.TrxLoadingDataGridView, 3))
                    Assert.Empty(Ui.Messages)
+                   f.Close()
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Search local right after opening lists the loadings of the shipment shown first, of the
+    ''' user's two.
+    ''' </summary>
+    <Fact>
+    Public Sub ReportOutSearchLocalListsTheShownShipmentsLoadings()
+        LogIn()
+        Env.Local("INSERT IGNORE INTO sales (sales_id, stockpile_id, entry_date) VALUES (7100, @p0, NOW())", Stockpile)
+        Env.Local("INSERT IGNORE INTO shipment (shipment_id, shipment_code, shipment_no, sales_id, entry_date) VALUES (7100, 'SC-0', 'SH-70', 7100, NOW())")
+        AddLoading(AddressOf Local, "ROS 1", 24000, 2)
+        Ui.Run(Sub()
+                   Dim f = OpenForm(Of ReportOut)("Button6_Click")
+                   Ui.Click(f, "Button3_Click")
+                   Assert.Contains("ROS 1", Column(f.TrxLoadingDataGridView, 3))
                    f.Close()
                End Sub)
     End Sub
@@ -272,6 +295,28 @@ Public Class ReportTests
                End Sub)
         Assert.Contains("Slip         : L-ROP 1", lines)
         Assert.Contains("Netto        : 26000", lines)
+    End Sub
+
+    ''' <summary>After the central Search, Print shows the central row's ticket.</summary>
+    <Fact>
+    Public Sub ReportOutPrintAfterCentralSearchShowsThatRowsTicket()
+        LogIn()
+        Dim id = AddLoading(AddressOf Central, "ROPC 1", 26500, 2)
+        Dim lines As List(Of String) = Nothing
+        Ui.Run(Sub()
+                   Dim f = OpenForm(Of ReportOut)("Button6_Click")
+                   Ui.Click(f, "Button1_Click")
+                   f.TrxLoadingDataGridView.CurrentCell = f.TrxLoadingDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = id).Cells(0)
+                   Ui.Answer(Of PrintTicketLoading)(Sub(t)
+                                                        lines = New List(Of String)(TicketLines(t))
+                                                        t.Close()
+                                                    End Sub)
+                   Ui.Click(f, "Button2_Click_1")
+                   f.Close()
+               End Sub)
+        Assert.Contains("Slip         : L-ROPC 1", lines)
+        Assert.Contains("No Kendaraan : ROPC 1", lines)
+        Assert.Contains("Netto        : 26500", lines)
     End Sub
 
     <Fact>

@@ -41,21 +41,20 @@ Public Class TimbangOutTests
         Return f
     End Function
 
-    ''' <summary>Runs act on TimbangOut opened for shipment n, then closes it.</summary>
+    ''' <summary>
+    ''' Runs act on TimbangOut opened for shipment n, then closes it as the window's close button
+    ''' does, which must close it whatever act did.
+    ''' </summary>
     Private Shared Sub WithForm(n As Integer, act As Action(Of TimbangOut))
         Ui.Run(Sub()
                    Dim f = Open(n)
                    Try
                        act(f)
                    Finally
-                       ' CLOSE hides the form and stops the scale and camera. The form is then disposed,
-                       ' as Close would, so that the next test's user gets a new one. (Close itself is
-                       ' cancelled on Mono, which validates every bound box, and the empty read-only id
-                       ' box fails; Windows validates only the focused control.)
-                       Ui.Click(f, "Button2_Click")
-                       f.Dispose()
+                       f.Close()
                    End Try
                End Sub)
+        Ui.Run(Sub() Assert.Null(Application.OpenForms("TimbangOut")))
     End Sub
 
     ''' <summary>Sets the scale's weight and waits until the form shows it.</summary>
@@ -191,9 +190,11 @@ Public Class TimbangOutTests
                       End Sub)
     End Sub
 
+    ''' <summary>With Cam on, the weigh-out saves the camera's picture under the name it stores.</summary>
     <Fact>
-    Public Sub CamStartsTheCamera()
+    Public Sub CamPhotoIsSavedWithTheWeighOut()
         Register(809)
+        TruckIn(809, 9000)
         WithForm(809, Sub(f)
                           Ui.Answer(Of AForge.Video.DirectShow.VideoCaptureDeviceForm)(Sub(d) CType(d.AcceptButton, Button).PerformClick())
                           Ui.Click(f, "ButtonCAMARA_Click")
@@ -202,8 +203,18 @@ Public Class TimbangOutTests
                           Do While bmp.GetValue(f) Is Nothing AndAlso DateTime.Now < until
                               Threading.Thread.Sleep(50)
                           Loop
-                          Assert.NotNull(bmp.GetValue(f))
+                          Check(f, 809)
+                          Scale(f, 20000)
+                          Ui.Click(f, "Button6_Click")
+                          Ui.Answer(Of PrintTicketLoading)(Sub(t) t.Close())
+                          Ui.Click(f, "Button1_Click")
                       End Sub)
+        Dim photo = CStr(Row(809, 2)("pic_truck_loading"))
+        Assert.EndsWith("000809001.png", photo)
+        Using img = Image.FromFile(photo)
+            Assert.True(img.Width > 0)
+        End Using
+        File.Delete(photo)
     End Sub
 
     ' Rules and branches the jobs rest on.
@@ -215,6 +226,7 @@ Public Class TimbangOutTests
                           f.NlTextBox.Text = ""
                           Ui.Click(f, "Button5_Click")
                           Ui.Click(f, "Button1_Click")
+                          f.NlTextBox.Text = "811"
                           f.Vehicle_noTextBox.Text = "KT 811 LD"
                           Ui.Click(f, "Button3_Click")
                           f.Vehicle_noTextBox.Text = "KT 811 LD"
@@ -240,14 +252,28 @@ Public Class TimbangOutTests
         Assert.Equal("000812002", Row(812)("slip_out"))
     End Sub
 
+    ''' <summary>
+    ''' Home shows TimbangOut again with a live weight after CLOSE, and after the window's close
+    ''' button once a truck was weighed in and out.
+    ''' </summary>
     <Fact>
     Public Sub ReopenedAfterCloseReadsTheScaleAgain()
         Register(810)
+        TruckIn(810, 9000)
         WithForm(810, Sub(f)
                           Ui.Click(f, "Button2_Click")
                           Ui.Click(Ui.Forms.Home, "Button2_Click")
                           Assert.Same(f, Ui.Forms.TimbangOut)
                           Scale(f, 4321)
+                          Check(f, 810)
+                          Ui.Click(f, "Button6_Click")
+                          Ui.Answer(Of PrintTicketLoading)(Sub(t) t.Close())
+                          Ui.Click(f, "Button1_Click")
+                          f.Close()
+                          Assert.True(f.IsDisposed)
+                          Ui.Click(Ui.Forms.Home, "Button2_Click")
+                          Scale(Ui.Forms.TimbangOut, 4322)
+                          Ui.Forms.TimbangOut.Close()
                       End Sub)
     End Sub
 End Class
