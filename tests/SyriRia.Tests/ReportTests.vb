@@ -116,26 +116,47 @@ Public Class ReportTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Print shows the selected row's ticket copy, whose Print puts it on the printer: the
+    ''' stand-in's PDF in ~/PDF.
+    ''' </summary>
     <Fact>
     Public Sub ReportPrintShowsTheTicketCopyOfTheSelectedRow()
         LogIn()
         AddWeighing("PRN 1", 1000)
         Dim second = AddWeighing("PRN 2", 2500, "CV Tiket")
         Dim lines As List(Of String) = Nothing
+        Dim pdfs = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {})
         Ui.Run(Sub()
                    Dim r = OpenForm(Of Report)("Button4_Click")
                    Search(r, "PRN")
                    r.TrxDataGridView.CurrentCell = r.TrxDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = second).Cells(0)
                    Ui.Answer(Of PrintTicketCopy)(Sub(f)
                                                      lines = New List(Of String)(TicketLines(f))
+                                                     GetType(PrintTicket).GetMethod("Button1_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
                                                      f.Close()
                                                  End Sub)
                    Ui.Click(r, "Button2_Click")
                    r.Close()
                End Sub)
+        Assert.Empty(Ui.Messages)
         Assert.Contains("Slip         : S-PRN 2-001", lines)
         Assert.Contains("Vendor       : CV Tiket", lines)
         Assert.Contains("Netto        : 2,500", lines)
+        ' cups-pdf writes the job a moment later.
+        Dim printed = ""
+        Dim until = Date.Now.AddSeconds(60)
+        Do Until printed.Contains("Netto") OrElse Date.Now > until
+            Threading.Thread.Sleep(500)
+            For Each pdf In If(Directory.Exists(pdfs), Directory.GetFiles(pdfs), {}).Except(before)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout '" & pdf & "' -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                printed = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+            Next
+        Loop
+        Assert.Matches("Slip +: S-PRN 2-001", printed)
+        Assert.Matches("Netto +: 2,500", printed)
     End Sub
 
     <Fact>
