@@ -298,46 +298,32 @@ Public Class ReportTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Print shows the loading ticket of the row selected, after Search local from the local
+    ''' database, after the central Search from the central one.
+    ''' </summary>
     <Fact>
     Public Sub ReportOutPrintShowsTheLoadingTicketOfTheSelectedRow()
         LogIn()
-        Dim id = AddLoading(AddressOf Local, "ROP 1", 26000, 2)
-        Dim lines As List(Of String) = Nothing
-        Ui.Run(Sub()
-                   Dim f = OpenForm(Of ReportOut)("Button6_Click")
-                   Ui.Click(f, "Button3_Click")
-                   f.TrxLoadingDataGridView.CurrentCell = f.TrxLoadingDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = id).Cells(0)
-                   Ui.Answer(Of PrintTicketLoading)(Sub(t)
-                                                        lines = New List(Of String)(TicketLines(t))
-                                                        t.Close()
-                                                    End Sub)
-                   Ui.Click(f, "Button2_Click_1")
-                   f.Close()
-               End Sub)
-        Assert.Contains("Slip         : L-ROP 1", lines)
-        Assert.Contains("Netto        : 26000", lines)
-    End Sub
-
-    ''' <summary>After the central Search, Print shows the central row's ticket.</summary>
-    <Fact>
-    Public Sub ReportOutPrintAfterCentralSearchShowsThatRowsTicket()
-        LogIn()
-        Dim id = AddLoading(AddressOf Central, "ROPC 1", 26500, 2)
-        Dim lines As List(Of String) = Nothing
-        Ui.Run(Sub()
-                   Dim f = OpenForm(Of ReportOut)("Button6_Click")
-                   Ui.Click(f, "Button1_Click")
-                   f.TrxLoadingDataGridView.CurrentCell = f.TrxLoadingDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = id).Cells(0)
-                   Ui.Answer(Of PrintTicketLoading)(Sub(t)
-                                                        lines = New List(Of String)(TicketLines(t))
-                                                        t.Close()
-                                                    End Sub)
-                   Ui.Click(f, "Button2_Click_1")
-                   f.Close()
-               End Sub)
-        Assert.Contains("Slip         : L-ROPC 1", lines)
-        Assert.Contains("No Kendaraan : ROPC 1", lines)
-        Assert.Contains("Netto        : 26500", lines)
+        For Each c In {New With {.search = "Button3_Click", .db = New Func(Of String, Object(), DataTable)(AddressOf Local), .plate = "ROP 1", .netto = 26000},
+                       New With {.search = "Button1_Click", .db = New Func(Of String, Object(), DataTable)(AddressOf Central), .plate = "ROPC 1", .netto = 26500}}
+            Dim id = AddLoading(c.db, c.plate, c.netto, 2)
+            Dim lines As List(Of String) = Nothing
+            Ui.Run(Sub()
+                       Dim f = OpenForm(Of ReportOut)("Button6_Click")
+                       Ui.Click(f, c.search)
+                       f.TrxLoadingDataGridView.CurrentCell = f.TrxLoadingDataGridView.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells(0).Value = id).Cells(0)
+                       Ui.Answer(Of PrintTicketLoading)(Sub(t)
+                                                            lines = New List(Of String)(TicketLines(t))
+                                                            t.Close()
+                                                        End Sub)
+                       Ui.Click(f, "Button2_Click_1")
+                       f.Close()
+                   End Sub)
+            Assert.Contains("Slip         : L-" & c.plate, lines)
+            Assert.Contains("No Kendaraan : " & c.plate, lines)
+            Assert.Contains("Netto        : " & c.netto, lines)
+        Next
     End Sub
 
     <Fact>
