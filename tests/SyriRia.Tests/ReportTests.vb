@@ -266,26 +266,14 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>
-    ''' Search local right after opening lists the loadings of the shipment shown first, of the
-    ''' user's two.
+    ''' Search local right after opening lists the loadings out of the shipment shown first, of
+    ''' the user's two.
     ''' </summary>
-    <Fact>
-    Public Sub ReportOutSearchLocalListsTheShownShipmentsLoadings()
-        LogIn()
-        Env.Local("INSERT IGNORE INTO sales (sales_id, stockpile_id, entry_date) VALUES (7100, @p0, NOW())", Stockpile)
-        Env.Local("INSERT IGNORE INTO shipment (shipment_id, shipment_code, shipment_no, sales_id, entry_date) VALUES (7100, 'SC-0', 'SH-70', 7100, NOW())")
-        AddLoading(AddressOf Local, "ROS 1", 24000, 2)
-        Ui.Run(Sub()
-                   Dim f = OpenForm(Of ReportOut)("Button6_Click")
-                   Ui.Click(f, "Button3_Click")
-                   Assert.Contains("ROS 1", Column(f.TrxLoadingDataGridView, 3))
-                   f.Close()
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub ReportOutSearchLocalListsTheShipmentsLocalLoadingsOut()
         LogIn()
+        Env.Local("INSERT IGNORE INTO sales (sales_id, stockpile_id, entry_date) VALUES (7100, @p0, NOW())", Stockpile)
+        Env.Local("INSERT IGNORE INTO shipment (shipment_id, shipment_code, shipment_no, sales_id, entry_date) VALUES (7100, 'SC-0', 'SH-70', 7100, NOW())")
         AddLoading(AddressOf Local, "ROL 1", 24000, 2)
         AddLoading(AddressOf Local, "ROL 2", 25000, 1)
         Ui.Run(Sub()
