@@ -250,7 +250,7 @@ Public Class Revisi
                     cmd.Parameters.AddWithValue("@stockpile_contract_id", stockpileContractIdnew)
                     cmd.Parameters.AddWithValue("@pecah_slip", CInt(CheckBox4.CheckState))
                     reader = cmd.ExecuteReader()
-                    TrxTableAdapter.InsertQuerytransactionrev(sendw, brutow, taraw, nettow, shrinkw, DriverTextBox.Text, "0", Login.userId, DateTime.Now, TextBox1.Text, SlipLabel1.Text, vendorId, stockpileContractId, CheckBox4.CheckState)
+                    TrxTableAdapter.InsertQuerytransactionrev(sendw, brutow, taraw, nettow, shrinkw, DriverTextBox.Text, "0", Login.userId, DateTime.Now, TextBox1.Text, SlipLabel1.Text, vendorIdnew, stockpileContractIdnew, CheckBox4.CheckState)
 
                     MessageBox.Show("Pengajuan revisi terkirim")
 

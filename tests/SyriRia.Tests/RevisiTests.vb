@@ -226,6 +226,26 @@ Public Class RevisiTests
                          {"send_weight", "bruto_weight", "tara_weight", "netto_weight", "shrink", "driver", "status", "entry_by", "note", "vendor_id", "stockpile_contract_id", "pecah_slip"}.Select(Function(c) r(c).ToString()).ToArray())
         Next
         Assert.Equal("KT7101", Rev(True, "RV-SUBMIT").Rows(0)("vehicle_no"))
+        ' Without a vendor Search, both copies keep the weighing's own vendor and contract, and the
+        ' ticket copy shows that vendor with the revised weights.
+        Dim same = Weighing("RV-SAME")
+        Dim lines As String() = Nothing
+        Ui.Run(Sub()
+                   OnRevisi(same, Sub(f)
+                                      f.Tarra_weightTextBox.Text = "17000"
+                                      Ui.Click(f, "Button3_Click")
+                                  End Sub)
+                   Ui.Answer(Of PrintTicketCopy)(Sub(t)
+                                                     lines = CType(GetType(PrintTicket).GetField("lines", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(t), List(Of String)).ToArray()
+                                                     t.Close()
+                                                 End Sub)
+                   Ui.Forms.PrintTicketCopy.ShowDialog()
+               End Sub)
+        For Each central In {True, False}
+            Assert.Equal({"701", "701"}, {Rev(central, "RV-SAME").Rows(0)("vendor_id").ToString(), Rev(central, "RV-SAME").Rows(0)("stockpile_contract_id").ToString()})
+        Next
+        Assert.Contains("Vendor       : Arang Jaya", lines)
+        Assert.Contains("Tarra        : 17,000", lines)
     End Sub
 
     <Fact>
