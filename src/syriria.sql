@@ -215,7 +215,8 @@ CREATE TABLE IF NOT EXISTS stockpile_contract (
 );
 
 -- kirim_entry_date and terima_entry_date are milliseconds since 1970 (Timbang.3 reads them with
--- from_unixtime(kirim_entry_date/1000)).
+-- from_unixtime(kirim_entry_date/1000)); they hold 0, as do the entry_by columns, until the letter is
+-- sent or received.
 CREATE TABLE IF NOT EXISTS surattugas (
   idsurattugas INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   no_surattugas VARCHAR(45),
@@ -230,11 +231,11 @@ CREATE TABLE IF NOT EXISTS surattugas (
   pic_vendor VARCHAR(100),
   supplier_freight_id INT,
   tglkirim DATETIME,
-  kirim_entry_by INT,
-  kirim_entry_date BIGINT NOT NULL,
+  kirim_entry_by INT NOT NULL DEFAULT 0,
+  kirim_entry_date BIGINT NOT NULL DEFAULT 0,
   tglterima DATETIME,
-  terima_entry_by INT,
-  terima_entry_date BIGINT,
+  terima_entry_by INT NOT NULL DEFAULT 0,
+  terima_entry_date BIGINT NOT NULL DEFAULT 0,
   status_srtgs INT,
   month INT,
   year INT,

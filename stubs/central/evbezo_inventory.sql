@@ -17,10 +17,10 @@ CREATE TABLE IF NOT EXISTS surattugas (
   send_weight DECIMAL(20,4),
   status VARCHAR(15),
   print INT,
-  kirim_entry_by INT,
-  kirim_entry_date BIGINT,          -- milliseconds since the epoch
-  terima_entry_by INT,
-  terima_entry_date BIGINT,
+  kirim_entry_by INT NOT NULL DEFAULT 0,
+  kirim_entry_date BIGINT NOT NULL DEFAULT 0,          -- milliseconds since the epoch
+  terima_entry_by INT NOT NULL DEFAULT 0,
+  terima_entry_date BIGINT NOT NULL DEFAULT 0,
   status_srtgs INT,
   month INT,
   year INT,

@@ -167,19 +167,20 @@ Public Class GetDataTests
 
     ''' <summary>
     ''' Get Surat Tugas keeps the form's tunnel: pressed twice, then Get Vehicle, each reaches the
-    ''' server. Without the server it shows the error and the form stays usable.
+    ''' server; a letter not yet received comes down with 0 entry values. Without the server it
+    ''' shows the error and the form stays usable.
     ''' </summary>
     <Fact>
     Public Sub GetSuratTugasKeepsTheTunnel()
         Dim st = Top("surattugas", "idsurattugas") + 1, c = Top("vehicle", "vehicle_id") + 1
-        Env.Central("INSERT INTO surattugas (idsurattugas, no_surattugas, stockpile_contract_id, vehicle_no, supir, send_weight, status, print, kirim_entry_by, kirim_entry_date, terima_entry_by, terima_entry_date, status_srtgs, month, year, stockpile_code, counter, note, notetext) " &
-                    "VALUES (@p0, 'GD-ST', 1, 'KT 1 ST', 'Joko', 30000, 'kirim', 0, 1, 1733054400000, 1, 1733054400000, 0, 12, 2024, 'T61', 'GDST0001', '', '')", st)
+        Env.Central("INSERT INTO surattugas (idsurattugas, no_surattugas, stockpile_contract_id, vehicle_no, supir, send_weight, status, print, status_srtgs, month, year, stockpile_code, counter, note, notetext) " &
+                    "VALUES (@p0, 'GD-ST', 1, 'KT 1 ST', 'Joko', 30000, 'kirim', 0, 0, 12, 2024, 'T61', 'GDST0001', '', '')", st)
         Env.Central("INSERT INTO vehicle (vehicle_id, vehicle_name) VALUES (@p0, 'GD ST')", c)
 
         OnGetData("Button11_Click", "Button11_Click", "Button5_Click")
 
         Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("connect"))
-        Assert.Equal(1, Value(Env.Local("SELECT COUNT(*) FROM surattugas WHERE idsurattugas = @p0", st)))
+        Assert.Equal(1, Value(Env.Local("SELECT COUNT(*) FROM surattugas WHERE idsurattugas = @p0 AND kirim_entry_by + kirim_entry_date + terima_entry_by + terima_entry_date = 0", st)))
         Assert.Equal(1, Value(Env.Local("SELECT COUNT(*) FROM vehicle WHERE vehicle_id = @p0", c)))
 
         Ui.Run(Sub()
