@@ -74,7 +74,7 @@ Public Class ReportTests
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(index).Value.ToString()).ToArray()
     End Function
 
-    Private Shared Function TicketLines(f As PrintTicket) As List(Of String)
+    Friend Shared Function TicketLines(f As PrintTicket) As List(Of String)
         Return CType(GetType(PrintTicket).GetField("lines", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), List(Of String))
     End Function
 

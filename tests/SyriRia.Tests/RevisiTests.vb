@@ -236,7 +236,7 @@ Public Class RevisiTests
                                       Ui.Click(f, "Button3_Click")
                                   End Sub)
                    Ui.Answer(Of PrintTicketCopy)(Sub(t)
-                                                     lines = CType(GetType(PrintTicket).GetField("lines", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(t), List(Of String)).ToArray()
+                                                     lines = ReportTests.TicketLines(t).ToArray()
                                                      t.Close()
                                                  End Sub)
                    Ui.Forms.PrintTicketCopy.ShowDialog()
