@@ -38,7 +38,7 @@ Public Class Login
         If p.Count > 1 Then
             For Each ps As Process In p
                 Try
-                    ps.Kill()
+                    If ps.Id <> Process.GetCurrentProcess().Id Then ps.Kill()
                 Catch e As Exception
                 End Try
             Next
@@ -173,7 +173,7 @@ Public Class Login
                         ' found the driver entity
                         Dim ManufactureValue As Object = service("manufacturer")
 
-                        If ManufactureValue = "ATEN" Or ManufactureValue = "Prolific" Or ManufactureValue = "wch.cn" Then
+                        If (ManufactureValue = "ATEN" Or ManufactureValue = "Prolific" Or ManufactureValue = "wch.cn") AndAlso Convert.ToString(service("Name")).Contains("(" & Port & ")") Then
 
                             reader.Close()
                             com = "Update option_timbangan set com=@com where id_opt = @id_opt "

@@ -10,7 +10,7 @@ Namespace System.Management
             query = queryString
         End Sub
 
-        ' Win32_PnPEntity and Win32_PnPSignedDriver: one object per USB device.
+        ' Win32_PnPEntity and Win32_PnPSignedDriver: one object per USB device, with its Manufacturer and Name.
         Public Function [Get]() As ManagementObjectCollection
             Dim result As New ManagementObjectCollection()
             Dim words = query.Split({" "c, vbTab(0)}, StringSplitOptions.RemoveEmptyEntries)
@@ -28,6 +28,16 @@ Namespace System.Management
                 Dim item As New ManagementBaseObject()
                 Dim m = Path.Combine(dev, "manufacturer")
                 item.properties("Manufacturer") = If(File.Exists(m), File.ReadAllText(m).Trim(), Nothing)
+                ' As on Windows ("... (COM3)"), the name ends in the serial port the device gives, if any.
+                Dim product = Path.Combine(dev, "product")
+                item.properties("Name") = If(File.Exists(product), File.ReadAllText(product).Trim(), "")
+                For Each iface In Directory.GetDirectories(dev, Path.GetFileName(dev) & ":*")
+                    Dim ttys As New List(Of String)(Directory.GetDirectories(iface, "tty?*"))
+                    If Directory.Exists(Path.Combine(iface, "tty")) Then ttys.AddRange(Directory.GetDirectories(Path.Combine(iface, "tty")))
+                    For Each tty In ttys
+                        item.properties("Name") &= " (/dev/" & Path.GetFileName(tty) & ")"
+                    Next
+                Next
                 result.items.Add(item)
             Next
             Return result
