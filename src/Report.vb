@@ -44,6 +44,7 @@ Public Class Report
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Needs a selected row; cell 0 is the transaction_id column, so the ID column must stay
         ' first in the grid.
+        If TrxDataGridView.CurrentRow Is Nothing Then Exit Sub
         Home.trxId = TrxDataGridView.CurrentRow.Cells.Item(0).Value.ToString()
         PrintTicketCopy.ShowDialog()
     End Sub
@@ -232,15 +233,15 @@ Public Class Report
                 colIndex += 1
                 shXL.Cells(rowIndex, colIndex).Value = myReader("driver")
                 colIndex += 1
-                ' format(...,0) in the query returns text such as "12,345", so CInt reads it back
-                ' using the current culture's group separator.
-                shXL.Cells(rowIndex, colIndex).Value = CInt(myReader("send_weight")).ToString("N0")
+                ' format(...,0) in the query returns text such as "12,345", so it is read back
+                ' with the invariant culture's comma group separator.
+                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("send_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = CInt(myReader("bruto_weight")).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("bruto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = CInt(myReader("tarra_weight")).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("tarra_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = CInt(myReader("netto_weight")).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("netto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
                 colIndex += 1
                 shXL.Cells(rowIndex, colIndex).Value = myReader("block")
                 colIndex += 1
@@ -261,7 +262,7 @@ Public Class Report
                 colIndex = 1
                 totalrit += 1
                 ' Unlike the screen totals, these come from the exported rows themselves.
-                totalnetto += CInt(myReader("netto_weight"))
+                totalnetto += Integer.Parse(myReader("netto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture)
                 rowIndex += 1
             Loop
             ' The reader is done here; the totals and formatting below use only the sheet.
@@ -323,12 +324,14 @@ Public Class Report
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        If TrxDataGridView.CurrentRow Is Nothing Then Exit Sub
         Home.trxId = TrxDataGridView.CurrentRow.Cells.Item(0).Value.ToString()
         Revisi.ShowDialog()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' Same precondition as Print: a current row whose first cell holds the transaction ID.
+        If TrxDataGridView.CurrentRow Is Nothing Then Exit Sub
         Foto_DO.idtrx = TrxDataGridView.CurrentRow.Cells.Item(0).Value.ToString()
         Foto_DO.ShowDialog()
     End Sub

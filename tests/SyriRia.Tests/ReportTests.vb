@@ -176,6 +176,16 @@ Public Class ReportTests
                    Assert.Equal({"Total Rit", "2"}, rows(4).Take(2))
                    Assert.Equal({"Total Netto", "4,200"}, rows(5).Take(2))
                    Assert.Equal(6, rows.Length)
+                   ' The query's "1,200" still reads as 1200 where "." groups thousands (Indonesian).
+                   Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("id-ID")
+                   Try
+                       Ui.Click(r, "Button3_Click")
+                       rows = ExcelRows()
+                       Assert.Equal({"1.200", "3.000", "4.200"}, rows.Skip(2).Take(2).Select(Function(x) x(11)).OrderBy(Function(w) w).Append(rows(5)(1)))
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
                    r.Close()
                End Sub)
     End Sub
