@@ -54,7 +54,7 @@ Public Class ReportLoading
 
         Else
             MessageBox.Show("No Connection")
-            portfw.Stop()
+            If portfw IsNot Nothing Then portfw.Stop()
             client.Disconnect()
             client.Dispose()
             Me.Hide()
@@ -109,7 +109,9 @@ Public Class ReportLoading
             adp.Fill(dt)
             TrxLoadingDataGridView.DataSource = dt
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            con.Dispose()
         End Try
     End Sub
 End Class
