@@ -150,6 +150,7 @@ Public Class RevisiTiket
             End While
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
             con.Dispose()
@@ -164,6 +165,8 @@ Public Class RevisiTiket
             ' This recomputes from the current text boxes, so the stored weights match them even
             ' if Calculate was never pressed.
             calculate()
+            con = New MySqlConnection
+            con.ConnectionString = Login.connection
             con.Open()
             ' The new request starts with status 0. The timestamp is written in MySQL DATETIME
             ' text form.
@@ -180,6 +183,9 @@ Public Class RevisiTiket
             MessageBox.Show("Pengajuan revisi terkirim")
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
+        Catch ex As InvalidCastException
+            MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             con.Close()
         End Try
@@ -188,7 +194,11 @@ Public Class RevisiTiket
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        calculate()
+        Try
+            calculate()
+        Catch ex As InvalidCastException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub RevisiTiket_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -225,8 +235,10 @@ Public Class RevisiTiket
                     ' this stockpile and vendor.
                     Po_noComboBox.SelectedIndex = -1
                 Catch ex As Exception
+                    MessageBox.Show(ex.Message)
                 End Try
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
