@@ -57,6 +57,9 @@ Partial Public Class Timbang
     End If
     SerialEvents.Attach(SerialPort1)
 
+    reader.Close()
+    con.Close()
+
     If HaveInternetConnection() = True Then
       connectionInfo = New Renci.SshNet.PasswordConnectionInfo(GetData.host, GetData.hostport, GetData.userssh, GetData.passh)
 
