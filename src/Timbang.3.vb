@@ -11,7 +11,7 @@ Partial Public Class Timbang
         TrxDataGridView.DataSource = Nothing
 
 
-        Dim popupScan As Scan = New Scan
+        Using popupScan As Scan = New Scan
         popupScan.ShowDialog(Me)
 
         If popupScan.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -69,7 +69,10 @@ Partial Public Class Timbang
             End If
 
 
+        Else
+            Exit Sub
         End If
+        End Using
 
 
         ' The scale port is closed here and opened again through SerialPortOpen_timbangan once the
@@ -234,6 +237,8 @@ Partial Public Class Timbang
 
             Catch myerror As MySqlException
                 MessageBox.Show(myerror.Message)
+            Catch ex As InvalidCastException
+                MessageBox.Show(ex.Message)
             Finally
                 con.Dispose()
 
@@ -393,7 +398,7 @@ Partial Public Class Timbang
         Catch myerror As MySqlException
             MessageBox.Show(myerror.Message)
         Finally
-            con.Dispose()
+            If Po_noComboBox.SelectedIndex <> -1 And useSuratTugas = False Then con.Dispose()
 
         End Try
 
