@@ -60,6 +60,8 @@ Partial Public Class Timbang
             No_surattugasTextBox.Text = Scan.TextBox1.Text
 
 
+        Else
+            Exit Sub
         End If
         cekstat = 0
 
@@ -174,7 +176,7 @@ Partial Public Class Timbang
                 Netto_weightTextBox.Text = "0"
 
                 Me.con.Close()
-                ' The entry time is set only when the query completed without a MySqlException.
+                ' The entry time is set only when the query completed without an exception.
                 Transaction_inDateTimePicker.Value = DateTime.Now
                 If c = 0 Then
                     MessageBox.Show("Cannot find Surat Tugas/Rejected")
@@ -182,6 +184,9 @@ Partial Public Class Timbang
                 End If
 
             Catch ex As MySqlException
+                MessageBox.Show(ex.Message)
+
+            Catch ex As InvalidCastException
                 MessageBox.Show(ex.Message)
 
             Finally

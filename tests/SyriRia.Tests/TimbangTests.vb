@@ -290,6 +290,10 @@ Public Class TimbangTests
         WithTimbang("timbang", Sub(t)
                                    Scan(t, "Button2_Click", "610000010")
                                    Ui.Click(t, "Button3_Click")
+                                   ' A cancelled scan, of a letter or a ticket, loads nothing, not even the last letter.
+                                   Ui.Click(t, "Button2_Click")
+                                   Ui.Click(t, "Button9_Click")
+                                   Assert.Equal({"[Scan]", "[Scan]"}, Ui.Messages)
                                    Assert.Equal({"", "", "", "0"}, {t.No_surattugasTextBox.Text, t.Vehicle_noTextBox.Text, t.Vendor_nameTextBox.Text, t.Send_weightTextBox.Text})
                                    Assert.True(t.Stockpile_nameComboBox.Enabled)
                                    Assert.True(t.Button7.Enabled)
