@@ -501,7 +501,7 @@ Partial Class Timbang
         Me.Stockpile_nameComboBox.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
         Me.Stockpile_nameComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TrxBindingSource, "stockpile_name", True))
         Me.Stockpile_nameComboBox.DataSource = Me.StockpileBindingSource
-        Me.Stockpile_nameComboBox.DisplayMember = "stockpile_id"
+        Me.Stockpile_nameComboBox.DisplayMember = "stockpile_name"
         Me.Stockpile_nameComboBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Stockpile_nameComboBox.FormattingEnabled = True
         Me.Stockpile_nameComboBox.Location = New System.Drawing.Point(546, 117)
