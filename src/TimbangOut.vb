@@ -115,6 +115,7 @@ Public Class TimbangOut
             mysc9 = New MySqlCommand(qry, con)
             mysc9.Parameters.AddWithValue("@shipment_id", Shipment_codeComboBox.SelectedValue.ToString)
             reader = mysc9.ExecuteReader()
+            slipmax = 0
             While (reader.Read())
                 If IsDBNull(reader(0)) Then
                     slipmax = 0
@@ -127,7 +128,9 @@ Public Class TimbangOut
             con.Close()
         Catch myerror As MySqlException
             MsgBox(myerror.Message)
-
+            con.Close()
+            slipcode = Nothing
+            Exit Function
         End Try
         slipcount = slipmax + 1
         slipcode = (CType(Shipment_codeComboBox.SelectedValue, Integer)).ToString("D6") + slipcount.ToString("D3")
@@ -161,7 +164,7 @@ Public Class TimbangOut
             Try
                 SerialPort1.Open()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Function
@@ -204,10 +207,10 @@ Public Class TimbangOut
             End If
         Next
         ' DataReceived runs on a worker thread, so the call is re-entered on the UI thread through
-        ' Invoke. The parse then runs a second time on the same text.
+        ' BeginInvoke. The parse then runs a second time on the same text.
         If Me.TimbangTextBox.InvokeRequired Then
             Dim x As New settextcallback(AddressOf receivedtext)
-            Me.Invoke(x, New Object() {[text]})
+            Me.BeginInvoke(x, New Object() {[text]})
         Else
             'Timbang Textbox!
             Me.TimbangTextBox.Text = result.ToString
@@ -282,6 +285,9 @@ Public Class TimbangOut
             checktruck = TrxLoadingTableAdapter.ScalarQuerycheckTruckInLoading(Vehicle_noTextBox.Text)
             If checktruck = 0 Then
                 slipgen()
+                If slipcode Is Nothing Then
+                    Exit Sub
+                End If
                 Debug.WriteLine("insert")
                 Me.TrxLoadingTableAdapter.InsertQuerytrxIn(CType(Bruto_weightTextBox.Text, Int32), CType(Tara_weightTextBox.Text, Int32), CType(Netto_weightTextBox.Text, Int32), Shipment_codeComboBox.SelectedValue, CType(Login.userId, Int32), Date.Now, 0, Vehicle_noTextBox.Text, Date.Now, slipcode, DriverTextBox.Text, CType(NlTextBox.Text, Int32))
                 fill()
@@ -436,6 +442,10 @@ Public Class TimbangOut
 
     Private Sub ButtonCAMARA_Click(sender As Object, e As EventArgs) Handles ButtonCAMARA.Click
         If CAMARAS.ShowDialog = DialogResult.OK Then
+            If CAMARA IsNot Nothing Then
+                RemoveHandler CAMARA.NewFrame, AddressOf CAPTURAR
+                CAMARA.Stop()
+            End If
             CAMARA = CAMARAS.VideoDevice
             AddHandler CAMARA.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf CAPTURAR)
 
@@ -480,6 +490,9 @@ Public Class TimbangOut
             If reader.Item("truck_status") = 1 Then
                 ButtonCAMARA.Show()
                 Button7.Show()
+            Else
+                ButtonCAMARA.Hide()
+                Button7.Hide()
             End If
         End If
         con.Close()
