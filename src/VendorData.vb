@@ -16,7 +16,7 @@ Public Class VendorData
             ' ClearBeforeFill is True, so search results replace the listed rows.
             VendorTableAdapter.FillBytrxName(Me.SyririaDataSet.vendor, stockpileId, txtNamaKons.Text)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -24,10 +24,12 @@ Public Class VendorData
     ''' Setting DialogResult closes a form shown modally.
     ''' </summary>
     Private Sub VendorDataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles VendorDataGridView.CellClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub VendorDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles VendorDataGridView.CellContentClick
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 End Class

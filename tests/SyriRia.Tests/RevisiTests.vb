@@ -83,7 +83,7 @@ Public Class RevisiTests
 
     ''' <summary>Picks a vendor in the open VendorData: a click on the row's name.</summary>
     Private Shared Sub ClickRow(v As VendorData, row As Integer)
-        v.VendorDataGridView.CurrentCell = v.VendorDataGridView.Rows(row).Cells(1)
+        If row >= 0 Then v.VendorDataGridView.CurrentCell = v.VendorDataGridView.Rows(row).Cells(1)
         GetType(VendorData).GetMethod("VendorDataGridView_CellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
             Invoke(v, New Object() {v.VendorDataGridView, New DataGridViewCellEventArgs(1, row)})
     End Sub
@@ -170,6 +170,9 @@ Public Class RevisiTests
                                                        v.txtNamaKons.Text = "Makmur"
                                                        Ui.Click(v, "btnSearchNamaKons_Click")
                                                        Assert.Equal({"V702 - Batu Bara Makmur"}, Names(v))
+                                                       ' A click on the column header, to sort, picks no vendor.
+                                                       ClickRow(v, -1)
+                                                       Assert.Equal(DialogResult.None, v.DialogResult)
                                                        ClickRow(v, 0)
                                                    End Sub)
                                       Ui.Click(f, "Button7_Click")
