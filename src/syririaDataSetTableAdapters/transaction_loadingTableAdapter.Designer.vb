@@ -913,14 +913,14 @@ Namespace syririaDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT transaction_loading_id, bruto_weight, tara_weight, netto_weight, shipment_"& _ 
                 "id, entry_by, entry_date, truck_status, sync, vehicle_no, transaction_in, transa"& _ 
-                "ction_out, slip_out, driver, nl"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   transaction_l"& _ 
+                "ction_out, slip_out, driver, nl, pic_truck_loading"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   transaction_l"& _ 
                 "oading"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT transaction_loading_id, bruto_weight, tara_weight, netto_weight, shipment_"& _ 
                 "id, entry_by, entry_date, truck_status, sync, vehicle_no, transaction_in, transa"& _ 
-                "ction_out, slip_out, driver, nl"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   transaction_l"& _ 
+                "ction_out, slip_out, driver, nl, pic_truck_loading"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM   transaction_l"& _ 
                 "oading"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE (sync = 0) AND (truck_status = 2) AND (nl IS"& _ 
                 " NOT NULL)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
