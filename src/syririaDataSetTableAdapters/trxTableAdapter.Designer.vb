@@ -640,8 +640,8 @@ Namespace syririaDataSetTableAdapters
             Me._commandCollection(6).Connection = Me.Connection
             Me._commandCollection(6).CommandText = "SELECT t.transaction_id, t.slip_no, t.slip_retur, t.slip_upload, t.product_id, t"& _ 
                 ".stockpile_contract_id, t.shipment_id, t.transaction_date, t.loading_date, t.veh"& _ 
-                "icle_no, t.labor_id, COALESCE(t.unloading_cost_id, 0) AS Expr1, t.unloading_date"& _ 
-                ", "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  COALESCE(t.handling_cost_id, 0) AS Expr2, t.freight_co"& _ 
+                "icle_no, t.labor_id, COALESCE(t.unloading_cost_id, 0) AS unloading_cost_id, t.unloading_date"& _ 
+                ", "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  COALESCE(t.handling_cost_id, 0) AS handling_cost_id, t.freight_co"& _ 
                 "st_id, t.permit_no, t.do_no, t.transaction_type, t.vendor_id, FORMAT(t.send_weig"& _ 
                 "ht, 0) AS send_weight, FORMAT(t.bruto_weight, 0) AS bruto_weight, FORMAT(t.tarra"& _ 
                 "_weight, 0) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                  AS tarra_weight, FORMAT(t.netto_weight, 0) AS netto_"& _ 
