@@ -80,7 +80,7 @@ Public Class GetData
             End Try
         Else
             MessageBox.Show("No Connection")
-            Me.portfw.Stop()
+            If Me.portfw IsNot Nothing Then Me.portfw.Stop()
             Me.client.Disconnect()
             Me.client.Dispose()
             Me.Hide()

@@ -54,7 +54,7 @@ Public Class Revisi
             End Try
         Else
             MessageBox.Show("No Connection")
-            portfw.Stop()
+            If portfw IsNot Nothing Then portfw.Stop()
             client.Disconnect()
             client.Dispose()
             Me.Hide()

@@ -95,7 +95,7 @@ Public Class RevisiTiket
             End Try
         Else
             MessageBox.Show("No Connection")
-            portfw.Stop()
+            If portfw IsNot Nothing Then portfw.Stop()
             client.Disconnect()
             client.Dispose()
             Me.Hide()
