@@ -130,12 +130,12 @@ Public Class Revisi
                     Po_noComboBox.SelectedIndex = -1
 
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
 
                 End Try
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
 
         End If
@@ -173,7 +173,11 @@ Public Class Revisi
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        calculate()
+        Try
+            calculate()
+        Catch ex As InvalidCastException
+            MessageBox.Show(ex.Message)
+        End Try
 
 
     End Sub
@@ -202,6 +206,7 @@ Public Class Revisi
                 End While
             Catch ex As MySqlException
                 MessageBox.Show(ex.Message)
+                Exit Sub
             Finally
                 con.Close()
                 con.Dispose()
@@ -229,6 +234,8 @@ Public Class Revisi
                     ' Recalculates before the insert so the stored netto and shrink match the
                     ' current weight boxes even when Calculate was not pressed.
                     calculate()
+                    con = New MySqlConnection
+                    con.ConnectionString = Login.connection
                     con.Open()
 
 
@@ -256,6 +263,9 @@ Public Class Revisi
 
                 Catch ex As MySqlException
                     MessageBox.Show(ex.Message)
+                Catch ex As InvalidCastException
+                    MessageBox.Show(ex.Message)
+                    Exit Sub
                 Finally
                     con.Close()
 

@@ -138,7 +138,10 @@ Public Class RevisiTests
         Assert.Empty(Ui.Messages)
     End Sub
 
-    ''' <summary>Netto is bruto − tara; shrink is what the truck lost against the send weight, else 0.</summary>
+    ''' <summary>
+''' Netto is bruto − tara; shrink is what the truck lost against the send weight, else 0. An empty
+''' weight is reported by Calculate and Submit, which sends nothing.
+''' </summary>
     <Fact>
     Public Sub CalculateGivesNettoAndShrink()
         Dim id = Weighing("RV-CALC")
@@ -149,7 +152,12 @@ Public Class RevisiTests
                                       f.Tarra_weightTextBox.Text = "14000"
                                       Ui.Click(f, "Button1_Click")
                                       Assert.Equal({"31000", "0"}, {f.Netto_weightTextBox.Text, f.ShrinkTextBox.Text})
+                                      f.Tarra_weightTextBox.Text = ""
+                                      Ui.Click(f, "Button1_Click")
+                                      Ui.Click(f, "Button3_Click")
+                                      Assert.True(f.Visible)
                                   End Sub))
+        Assert.Equal(2, Ui.Messages.Count)
         Ui.Run(Sub() OnRevisiTiket(id, Sub(t)
                                            t.Bruto_weightTextBox.Text = "44000"
                                            Ui.Click(t, "Button1_Click")
@@ -157,7 +165,13 @@ Public Class RevisiTests
                                            t.Bruto_weightTextBox.Text = "47000"
                                            Ui.Click(t, "Button1_Click")
                                            Assert.Equal({"31000", "0"}, {t.Netto_weightTextBox.Text, t.ShrinkTextBox.Text})
+                                           t.Bruto_weightTextBox.Text = ""
+                                           Ui.Click(t, "Button1_Click")
+                                           Ui.Click(t, "Button3_Click")
+                                           Assert.True(t.Visible)
                                        End Sub))
+        Assert.Equal(2, Ui.Messages.Count)
+        Assert.Empty(Rev(True, "RV-CALC").Rows)
     End Sub
 
     <Fact>
