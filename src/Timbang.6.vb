@@ -17,7 +17,7 @@ Partial Public Class Timbang
         Stockpile_nameComboBox.DataSource = Nothing
         Stockpile_nameComboBox.Text = ""
 
-        Dim Scan As New Scan
+        Using Scan As New Scan
         Scan.ShowDialog(Me)
         If Scan.DialogResult = Windows.Forms.DialogResult.OK Then
             If Scan.TextBox1.Text = "" Then
@@ -63,6 +63,7 @@ Partial Public Class Timbang
         Else
             Exit Sub
         End If
+        End Using
         cekstat = 0
 
         ' The scale port is closed during the database lookup and reopened further down.
