@@ -154,7 +154,7 @@ Partial Public Class Timbang
     ' text again there before setting the box.
     If TimbangTextBox.InvokeRequired Then
       Dim x As New settextcallback(AddressOf receivedtext)
-      Invoke(x, New Object() {[text]})
+      BeginInvoke(x, New Object() {[text]})
     Else
       TimbangTextBox.Text = sumBy2.ToString
     End If
