@@ -92,7 +92,9 @@ Public Class ReportOut
             ' matches appear.
             TrxLoadingDataGridView.DataSource = dt
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            con.Dispose()
         End Try
     End Sub
 
