@@ -49,13 +49,10 @@ Public Class GetData
         Me.connectionInfo.Timeout = TimeSpan.FromSeconds(30)
         Me.client = New SshClient(Me.connectionInfo)
 
-        Dim aa As Exception
-
         Try
             Me.client.Connect()
         Catch ex As Exception
-            aa = ex
-            MessageBox.Show(aa.Message)
+            MessageBox.Show(ex.Message)
             ' When Connect throws, the method returns with portfw still Nothing. The teardown in
             ' GetData_FormClosing gets past that only through its own Try blocks.
             Exit Sub
@@ -70,13 +67,10 @@ Public Class GetData
 
             Me.client.AddForwardedPort(Me.portfw)
 
-            Dim bb As Exception
-
             Try
                 Me.portfw.Start()
             Catch ex As Exception
-                bb = ex
-                MessageBox.Show(bb.Message)
+                MessageBox.Show(ex.Message)
             End Try
         Else
             MessageBox.Show("No Connection")
@@ -1304,13 +1298,10 @@ Public Class GetData
         Me.connectionInfo.Timeout = TimeSpan.FromSeconds(30)
         Me.client = New SshClient(Me.connectionInfo)
 
-        Dim aa As Exception
-
         Try
             Me.client.Connect()
         Catch ex As Exception
-            aa = ex
-            MessageBox.Show(aa.Message)
+            MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
