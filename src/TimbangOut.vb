@@ -472,7 +472,7 @@ Public Class TimbangOut
 
     End Sub
 
-    Private Sub TrxLoadingDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles TrxLoadingDataGridView.CellClick
+    Private Sub TrxLoadingDataGridView_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles TrxLoadingDataGridView.CellClick
         con = New MySqlConnection
         con.ConnectionString = Login.connection2
         con.Open()
@@ -499,7 +499,7 @@ Public Class TimbangOut
     End Sub
 
 
-    Private Sub TrxLoadingDataGridView_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles TrxLoadingDataGridView.CellContentClick
+    Private Sub TrxLoadingDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles TrxLoadingDataGridView.CellContentClick
         ' Cells(0) is the vehicle_no column.
         MessageBox.Show("Vechile No : " + TrxLoadingDataGridView.CurrentRow.Cells(0).Value.ToString + " Berhasil dipilih")
         Me.transaction_id_text.Text = TrxLoadingDataGridView.CurrentRow.Cells(9).Value.ToString()
