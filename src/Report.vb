@@ -214,6 +214,9 @@ Public Class Report
             colIndex = 1
             totalrit = 0
             totalnetto = 0
+            ' format(...,0) in the query returns text such as "12,345", so a weight is read back
+            ' with the invariant culture's comma group separator.
+            Dim weight = Function(column As String) Integer.Parse(myReader(column).ToString(), NumberStyles.Number, CultureInfo.InvariantCulture)
             Do While myReader.Read
                 'tambahkan data di sini
                 shXL.Cells(rowIndex, colIndex).Font.Bold = True
@@ -233,15 +236,13 @@ Public Class Report
                 colIndex += 1
                 shXL.Cells(rowIndex, colIndex).Value = myReader("driver")
                 colIndex += 1
-                ' format(...,0) in the query returns text such as "12,345", so it is read back
-                ' with the invariant culture's comma group separator.
-                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("send_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = weight("send_weight").ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("bruto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = weight("bruto_weight").ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("tarra_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = weight("tarra_weight").ToString("N0")
                 colIndex += 1
-                shXL.Cells(rowIndex, colIndex).Value = Integer.Parse(myReader("netto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture).ToString("N0")
+                shXL.Cells(rowIndex, colIndex).Value = weight("netto_weight").ToString("N0")
                 colIndex += 1
                 shXL.Cells(rowIndex, colIndex).Value = myReader("block")
                 colIndex += 1
@@ -262,7 +263,7 @@ Public Class Report
                 colIndex = 1
                 totalrit += 1
                 ' Unlike the screen totals, these come from the exported rows themselves.
-                totalnetto += Integer.Parse(myReader("netto_weight").ToString(), NumberStyles.Number, CultureInfo.InvariantCulture)
+                totalnetto += weight("netto_weight")
                 rowIndex += 1
             Loop
             ' The reader is done here; the totals and formatting below use only the sheet.
