@@ -337,7 +337,7 @@ Public Class ReportOut
             ' The range starts at A2, so the title row gets no border. Each other row with a value
             ' in column A is bordered from A to the last used column.
             For Each grid In xlWorkSheet.Range("A2:A" & intRowFin)
-                If grid.Value.ToString <> "" And grid.value.ToString > "" Then
+                If CStr(grid.Value) <> "" And CStr(grid.value) > "" Then
                     r = grid.Row
                     c = grid.Column
                     ' Select only works on the active sheet of a visible application, which is why

@@ -329,7 +329,8 @@ Public Class ReportTests
         LogIn()
         Dim day = #3/3/2020 10:00:00 AM#
         AddLoading(AddressOf Local, "ROX 1", 27000, 2, day)
-        AddLoading(AddressOf Local, "ROX 2", 1500, 2, day)
+        ' A loading without an NL leaves its first cell empty.
+        Env.Local("UPDATE transaction_loading SET nl = NULL WHERE transaction_loading_id = @p0", AddLoading(AddressOf Local, "ROX 2", 1500, 2, day))
         Ui.Run(Sub()
                    Dim f = OpenForm(Of ReportOut)("Button6_Click")
                    f.DateTimePicker1.Value = day
@@ -338,6 +339,7 @@ Public Class ReportTests
                    Dim rows = ExcelRows()
                    Assert.Equal({"nl", "Shipment Code", "Vehicle No"}, rows(1).Take(3))
                    Assert.Equal({"ROX 1", "ROX 2"}, rows.Skip(2).Take(2).Select(Function(x) x(2)).OrderBy(Function(p) p))
+                   Assert.Equal({"", "7"}, rows.Skip(2).Take(2).Select(Function(x) x(0)).OrderBy(Function(n) n))
                    Assert.Equal({"Total Rit", "2"}, rows(4).Take(2))
                    Assert.Equal({"Total Netto", "28,500"}, rows(5).Take(2))
                    f.Close()
