@@ -51,8 +51,13 @@ Public Class Report
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Dim sql As String = ""
-        ' Uses date2 from the last Search click, not a fresh value from DateTimePicker2, so the
-        ' export range follows the last search.
+        ' The end date is worked out from the pickers as Search does, so the export covers the
+        ' range the pickers show even before any Search.
+        If DateTimePicker1.Value.Date = DateTimePicker2.Value.Date And DateTimePicker1.Value.Date = Date.Now.Date Then
+            date2 = DateTimePicker1.Value.Date.AddDays(1)
+        Else
+            date2 = DateTimePicker2.Value.Date
+        End If
         myConn = New MySqlConnection(Login.connection2)
         Try
             Dim appXL As Excel.Application

@@ -166,6 +166,10 @@ Public Class ReportTests
         AddWeighing("EXP 2", 3000, "PT Dua")
         Ui.Run(Sub()
                    Dim r = OpenForm(Of Report)("Button4_Click")
+                   ' Before any Search, the export takes its range from the pickers.
+                   r.txtnopol.Text = "EXP"
+                   Ui.Click(r, "Button3_Click")
+                   Assert.Equal(6, ExcelRows().Length)
                    Search(r, "EXP")
                    Ui.Click(r, "Button3_Click")
                    Dim rows = ExcelRows()
