@@ -102,8 +102,8 @@ Public Class ReportOut
         Try
             If Shipment_codeComboBox.Text = "" Then
                 ' An empty shipment box searches all shipments. Otherwise SelectedValue is the
-                ' shipment_id from ValueMember. If the typed text matches no item, this throws and
-                ' the Catch leaves the grid as it was.
+                ' shipment_id from ValueMember. If the typed text matches no item, this throws, the
+                ' Catch shows the error and the grid stays as it was.
                 Me.TrxLoadingTableAdapter.FillBytrxloadingdate(Me.SyririaDataSet.trxLoading, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date.AddDays(1), 2, CType(Login.userId, Integer?))
             Else
                 Me.TrxLoadingTableAdapter.FillBytrxloadingdateandshipment(Me.SyririaDataSet.trxLoading, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date.AddDays(1), 2, CType(Shipment_codeComboBox.SelectedValue.ToString, Integer?), CType(Login.userId, Integer?))
@@ -111,7 +111,7 @@ Public Class ReportOut
 
             TrxLoadingDataGridView.DataSource = TrxLoadingBindingSource
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -296,6 +296,11 @@ Public Class ReportTests
                    Dim plates = Column(f.TrxLoadingDataGridView, 3)
                    Assert.Contains("ROL 1", plates)
                    Assert.DoesNotContain("ROL 2", plates)
+                   ' A typed shipment that is not in the list is refused with a message.
+                   f.Shipment_codeComboBox.SelectedIndex = -1
+                   f.Shipment_codeComboBox.Text = "SH-NONE"
+                   Ui.Click(f, "Button3_Click")
+                   Assert.Single(Ui.Messages)
                    f.Close()
                End Sub)
     End Sub
