@@ -1123,7 +1123,7 @@ Public Class GetData
 
             While (reader.Read)
 
-                ShipmentTableAdapter.InsertQuerysyncShipment(reader("shipment_id"), reader("shipment_code"), reader("shipment_no"), reader("sales_id"))
+                Master_vesselTableAdapter.InsertQuerysyncVessel(reader("master_vessel_id"), reader("vessel_name").ToString)
             End While
 
         Catch ex As MySqlException

@@ -71,6 +71,18 @@ Public Class GetDataTests
     End Sub
 
     <Fact>
+    Public Sub SyncVesselCopiesNewCentralVessels()
+        Dim id = Top("master_vessel", "master_vessel_id") + 3
+        Env.Central("INSERT INTO master_vessel (master_vessel_id, vessel_name) VALUES (@p0, 'GD vessel')", id)
+        Ui.Run(Sub()
+                   Ui.Click(Ui.Forms.Home, "Button3_Click")
+                   Ui.Forms.GetData.syncVessel()
+                   Ui.Forms.GetData.Close()
+               End Sub)
+        Assert.Equal("GD vessel", CStr(Env.Local("SELECT vessel_name FROM master_vessel WHERE master_vessel_id = @p0", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub WithNothingNewTheButtonsSaySo()
         Dim last = Top("labor", "labor_id") + 1
         Env.Local("INSERT INTO labor (labor_id, labor_name, pph_tax_id) VALUES (@p0, 'GD same', 1)", last)
