@@ -134,18 +134,16 @@ Partial Public Class Timbang
                     Bruto_weightTextBox.Text = "0"
                     Tarra_weightTextBox.Text = "0"
                     Netto_weightTextBox.Text = "0"
-                    ' On success, the tunnel is torn down after each lookup, and the next lookup
-                    ' builds a new one.
                     con.Close()
-                    portfw.Stop()
-                    client.Disconnect()
 
                 Catch ex As MySqlException
                     MessageBox.Show(ex.Message)
                 Finally
-                    ' After a MySqlException the stop and disconnect above are skipped, and the
-                    ' forward stays open until the form closes.
+                    ' The tunnel is torn down after each lookup, also when it fails, and the next
+                    ' lookup builds a new one.
                     con.Dispose()
+                    portfw.Stop()
+                    client.Disconnect()
                 End Try
 
 
