@@ -164,7 +164,7 @@ Public Class Revisi
         Catch ex As MySqlException
             MessageBox.Show(ex.Message)
         Finally
-            con.Dispose()
+            If con IsNot Nothing Then con.Dispose()
         End Try
 
         ' Runs whether or not the lookup ran. A cleared selection gives Nothing, which becomes 0
