@@ -32,4 +32,10 @@ Public Class DataSetTests
         Assert.Equal("B 9 YRD", ds.trx.Single().vehicle_no)
         Assert.Equal(1L, trx.ScalarQuerycheckTruckIn("B 9 YRD"))
     End Sub
+
+    <Fact>
+    Public Sub LoadingSlipCheckReadsTheShipmentsLastSlip()
+        Env.Local("INSERT INTO transaction_loading (shipment_id, slip_out) VALUES (9301, 'OUT-007'), (9301, 'OUT-008'), (9302, 'OUT-101')")
+        Assert.Equal("008", New trxLoadingTableAdapter().ScalarQuerycekslip(9301))
+    End Sub
 End Class
