@@ -31,8 +31,8 @@ Public Class GetData
     Dim ini As Integer = 0
     Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
-    Public userssh As String = "syncuser"
-    Public passh As String = "CHANGE_ME"
+    Public userssh As String = My.Settings.GetDataSshUser
+    Public passh As String = My.Settings.GetDataSshPassword
     ''' <summary>
     ''' Server MAX per table, also kept between clicks. When a server query fails, the old value is
     ''' what gets compared.
@@ -1294,7 +1294,7 @@ Public Class GetData
         End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Me.connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, "syncuser", "CHANGE_ME")
+        Me.connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, userssh, passh)
         Me.connectionInfo.Timeout = TimeSpan.FromSeconds(30)
         Me.client = New SshClient(Me.connectionInfo)
 

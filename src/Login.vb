@@ -56,7 +56,7 @@ Public Class Login
         End Try
     End Function
     Private Function loginSsh()
-        connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, "adminjatim", "<SSH_PASSWORD>")
+        connectionInfo = New PasswordConnectionInfo(My.Settings.SshHost, 8181, My.Settings.LoginSshUser, My.Settings.LoginSshPassword)
         connectionInfo.Timeout = System.TimeSpan.FromSeconds(30)
         client = New SshClient(connectionInfo)
         client.Connect()

@@ -22,8 +22,8 @@ Public Class ReportLoading
     'setingan awal ssh
     Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
-    Public userssh As String = "scaleadmin"
-    Public passh As String = "<ssh-password>"
+    Public userssh As String = My.Settings.ReportLoadingSshUser
+    Public passh As String = My.Settings.ReportLoadingSshPassword
 
     Private Sub ReportLoading_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         WindowState = FormWindowState.Maximized

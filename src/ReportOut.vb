@@ -18,8 +18,8 @@ Public Class ReportOut
 
     Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
-    Public userssh As String = "sshuser"
-    Public passh As String = "<ssh-password>"
+    Public userssh As String = My.Settings.ReportOutSshUser
+    Public passh As String = My.Settings.ReportOutSshPassword
     Dim totalrit, r, c, totalnetto As Integer
 
     Private Sub ReportOut_Load(sender As Object, e As EventArgs) Handles MyBase.Load

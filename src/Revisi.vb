@@ -21,8 +21,8 @@ Public Class Revisi
     Dim ini As Integer = 0
     Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
-    Public userssh As String = "SSH_USER_PLACEHOLDER"
-    Public passh As String = "SSH_PASSWORD_PLACEHOLDER"
+    Public userssh As String = My.Settings.RevisiSshUser
+    Public passh As String = My.Settings.RevisiSshPassword
     '
     Dim sendw, brutow, taraw, nettow, shrinkw, cekslip As Integer
     Dim revtiket = 0

@@ -37,8 +37,8 @@ Public Class RevisiTiket
     Dim ini As Integer = 0
     Public host As String = My.Settings.SshHost
     Public hostport As Integer = 8181
-    Public userssh As String = "tunneluser"
-    Public passh As String = "<ssh-password>"
+    Public userssh As String = My.Settings.RevisiTiketSshUser
+    Public passh As String = My.Settings.RevisiTiketSshPassword
     'end checking
 
 

@@ -58,6 +58,150 @@ Namespace My
                 Return CType(Me("CentralDbHost"),String)
             End Get
         End Property
+        
+        '''<summary>
+        '''GetData's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property GetDataSshUser() As String
+            Get
+                Return CType(Me("GetDataSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''GetData's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property GetDataSshPassword() As String
+            Get
+                Return CType(Me("GetDataSshPassword"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''Login's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property LoginSshUser() As String
+            Get
+                Return CType(Me("LoginSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''Login's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property LoginSshPassword() As String
+            Get
+                Return CType(Me("LoginSshPassword"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''ReportLoading's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property ReportLoadingSshUser() As String
+            Get
+                Return CType(Me("ReportLoadingSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''ReportLoading's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property ReportLoadingSshPassword() As String
+            Get
+                Return CType(Me("ReportLoadingSshPassword"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''ReportOut's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property ReportOutSshUser() As String
+            Get
+                Return CType(Me("ReportOutSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''ReportOut's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property ReportOutSshPassword() As String
+            Get
+                Return CType(Me("ReportOutSshPassword"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''Revisi's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property RevisiSshUser() As String
+            Get
+                Return CType(Me("RevisiSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''Revisi's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property RevisiSshPassword() As String
+            Get
+                Return CType(Me("RevisiSshPassword"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''RevisiTiket's SSH account on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property RevisiTiketSshUser() As String
+            Get
+                Return CType(Me("RevisiTiketSshUser"),String)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''RevisiTiket's SSH password on the central server. It has no compiled default: App.config gives it.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property RevisiTiketSshPassword() As String
+            Get
+                Return CType(Me("RevisiTiketSshPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
